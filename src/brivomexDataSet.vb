@@ -1,0 +1,7 @@
+Partial Class brivomexDataSet
+
+    Partial Class valbera_fornecedorDataTable
+
+    End Class
+
+End Class
