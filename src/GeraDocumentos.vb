@@ -1,7 +1,7 @@
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.DocumentObjectModel.IO
-Imports MigraDoc.Rendering
-Imports MigraDoc.DocumentObjectModel.Tables
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.DocumentObjectModel.IO
+Imports MigraDocCore.Rendering
+Imports MigraDocCore.DocumentObjectModel.Tables
 Imports System.IO
 
 ''' <summary>
@@ -46,7 +46,7 @@ Public Class GeraDocumentos
             DdlWriter.WriteToFile(document, "Migradoc.mddd1")
             ' The True argument makes the renderer write text as Unicode, which covers the
             ' accented labels.
-            Dim monitor As New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+            Dim monitor As New PdfDocumentRenderer(True)
             monitor.Document = document
             ' Layout happens here. The page number and page count fields in the footer get their
             ' values only during this render.
@@ -89,7 +89,7 @@ Public Class GeraDocumentos
         ' afterwards are landscape. The calls below also depend on their order: styles first, then
         ' DefinirSessõesdeConteudo. That section is the LastSection that DefinirParagrafos writes
         ' into.
-        documento.DefaultPageSetup.Orientation = MigraDoc.DocumentObjectModel.Orientation.Landscape
+        documento.DefaultPageSetup.Orientation = MigraDocCore.DocumentObjectModel.Orientation.Landscape
 
         'Defina os estilos que serão usados no documento
         DefinirEstilos(documento)
@@ -159,12 +159,12 @@ Public Class GeraDocumentos
         'Pegue estilo Header da Classe Header
         estilo = Documento.Styles("Header")
         'seu texto estará voltado p/ direita
-        estilo.ParagraphFormat.AddTabStop("16cm", MigraDoc.DocumentObjectModel.TabAlignment.Right)
+        estilo.ParagraphFormat.AddTabStop("16cm", MigraDocCore.DocumentObjectModel.TabAlignment.Right)
 
         'Pegue o estilo para  Footer
         estilo = Documento.Styles("Footer")
         'eles serão centralizados
-        estilo.ParagraphFormat.AddTabStop("8cm", MigraDoc.DocumentObjectModel.TabAlignment.Center)
+        estilo.ParagraphFormat.AddTabStop("8cm", MigraDocCore.DocumentObjectModel.TabAlignment.Center)
 
         'Crie um estilo de contenção de Texto
         estilo = Documento.Styles.AddStyle("TextBox", "Normal")
@@ -180,7 +180,7 @@ Public Class GeraDocumentos
         'Crie o estilo TOC Baseado em Normal
         estilo = Documento.Styles.AddStyle("TOC", "Normal")
         'Ele terá potos de liderança da esquerda para direita
-        estilo.ParagraphFormat.AddTabStop("16cm", MigraDoc.DocumentObjectModel.TabAlignment.Right, TabLeader.Dots)
+        estilo.ParagraphFormat.AddTabStop("16cm", MigraDocCore.DocumentObjectModel.TabAlignment.Right, TabLeader.Dots)
         'Ele terá cor azul
         estilo.ParagraphFormat.Font.Color = Colors.Blue
 
@@ -534,7 +534,7 @@ Public Class GeraDocumentos
             arow.Cells(7).AddParagraph(FormatCurrency(Itens.Tables("Pedidos").Rows(0).Item("totalliquido").ToString, 2))
 
             'Faça a grid aparecer ao redor de todas as células colocadas na tabela
-            table.SetEdge(0, 0, 8, (Itens.Tables("Itens").Rows.Count) + 1, Edge.Box, MigraDoc.DocumentObjectModel.BorderStyle.Single, 1, Colors.Black)
+            table.SetEdge(0, 0, 8, (Itens.Tables("Itens").Rows.Count) + 1, Edge.Box, MigraDocCore.DocumentObjectModel.BorderStyle.Single, 1, Colors.Black)
             'Adicione a tabela ao documento
             Documento.LastSection.Add(table)
             'paragrafo final
@@ -668,7 +668,7 @@ Public Class GeraDocumentos
         ft = para.AddFormattedText("Cor")
         para.AddText(", a ")
 
-        ft = para.AddFormattedText("fonte ", New MigraDoc.DocumentObjectModel.Font("Segoe Print"))
+        ft = para.AddFormattedText("fonte ", New MigraDocCore.DocumentObjectModel.Font("Segoe Print"))
         para.AddText(".")
         para.AddLineBreak()
 
@@ -793,7 +793,7 @@ Public Class GeraDocumentos
 
         ' The box starts at cell 0,0 and covers 2 columns and 3 rows: the header and the two data
         ' rows. Adding a row or a column means raising these counts.
-        tabela.SetEdge(0, 0, 2, 3, Edge.Box, MigraDoc.DocumentObjectModel.BorderStyle.Single, 1.5, Colors.Black)
+        tabela.SetEdge(0, 0, 2, 3, Edge.Box, MigraDocCore.DocumentObjectModel.BorderStyle.Single, 1.5, Colors.Black)
         'Adicione a tabela no documento
         Documento.LastSection.Add(tabela)
     End Sub

@@ -11,7 +11,7 @@ Public Class Versao
 
         Try
             Dim dt_pedidos As New DataTable()
-            Dim adapter_pedidos As SqlClient.SqlDataAdapter = DataAdapter("select * from (" + views.dpcv_pedidos + ") dpcv_pedidos where situacaope = '0' or situacaope = '3' or situacaope = 'F'", ConexãoBD_Cliente.RetConexão)
+            Dim adapter_pedidos As OleDb.OleDbDataAdapter = DataAdapter("select * from (" + views.dpcv_pedidos + ") dpcv_pedidos where situacaope = '0' or situacaope = '3' or situacaope = 'F'", ConexãoBD_Cliente.RetConexão)
             adapter_pedidos.Fill(dt_pedidos)
 
             If dt_pedidos.Rows.Count > 0 Then

@@ -10,7 +10,7 @@ Public Class frmCasadinha
             ' promotions and leaves Cod_bonif unchanged. If the query throws, the table stays
             ' empty and the lookup goes ahead.
             Dim cmdtemp As String = "select c.bloqbonifprod from valbera_cliente c where c.cod_cliente = 33337 and c.bloqbonifprod = 'S'"
-            Dim datemp As SqlClient.SqlDataAdapter = AtualizacaoWS.DataAdapter(cmdtemp, principal.ConexãoBD_Remoto.RetConexão)
+            Dim datemp As OleDb.OleDbDataAdapter = AtualizacaoWS.DataAdapter(cmdtemp, principal.ConexãoBD_Remoto.RetConexão)
             datemp.Fill(dtteste)
         Catch ex As Exception
 

@@ -18,9 +18,9 @@ Public Class frmTitulos
     Private Sub CarregaComboboxes()
         Dim dt As New DataTable
         Dim dtb As New DataTable
-        Dim daClientes As SqlCeDataAdapter = AtualizacaoWS.DataAdapter("select cod_cliente, cod_cliente & ' - ' & razao as razao from valbera_cliente", ConexãoBD_Remoto.RetConexão)
+        Dim daClientes As OleDb.OleDbDataAdapter = AtualizacaoWS.DataAdapter("select cod_cliente, cod_cliente & ' - ' & razao as razao from valbera_cliente", ConexãoBD_Remoto.RetConexão)
         daClientes.Fill(dt)
-        Dim daClientesb As SqlCeDataAdapter = AtualizacaoWS.DataAdapter("select cod_cliente, cod_cliente & ' - ' & razao as razao from valbera_cliente", ConexãoBD_Remoto.RetConexão)
+        Dim daClientesb As OleDb.OleDbDataAdapter = AtualizacaoWS.DataAdapter("select cod_cliente, cod_cliente & ' - ' & razao as razao from valbera_cliente", ConexãoBD_Remoto.RetConexão)
         daClientesb.Fill(dtb)
         cboClientes.DataSource = dtb
         ' The grid column shows "code - razao" text for each cod_cliente.
@@ -35,7 +35,7 @@ Public Class frmTitulos
     ''' Entry point: Load binds bsTitulos to titulos, so the table must be filled before ShowDialog.
     ''' </summary>
     Public Sub CarregaTitulos()
-        Dim da As SqlCeDataAdapter = AtualizacaoWS.DataAdapter("select * from valbera_titulo order by dtaemissao asc, dtavencimento asc", ConexãoBD_Remoto.RetConexão)
+        Dim da As OleDb.OleDbDataAdapter = AtualizacaoWS.DataAdapter("select * from valbera_titulo order by dtaemissao asc, dtavencimento asc", ConexãoBD_Remoto.RetConexão)
         da.Fill(titulos)
         If titulos.Rows.Count > 0 Then
             Me.ShowDialog()
