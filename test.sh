@@ -3,5 +3,5 @@
 # no display.
 cd "$(dirname "$0")" || exit 1
 if [ -z "$DISPLAY" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24" "$0" "$@"; fi
-export MONO_IOMAP=all
+source ./ambiente.sh || exit 1
 dotnet test tests/ElnoNix.Tests "$@"

@@ -1,0 +1,71 @@
+Imports System.Diagnostics
+
+' What a test needs before it reaches a job: the program's folder with its own data, opened the way
+' Sub Main opens it. test.sh starts the stand-in server and FTP and puts 7z.exe on PATH.
+Friend Module Ambiente
+
+    ' The seed's previous orders and returns belong to this licence; the server still refuses it.
+    Public Const LicencaTeste As String = "LIC-TESTE-01"
+
+    Public ReadOnly Raiz As String = AchaRaiz()
+
+    Private Function AchaRaiz() As String
+        Dim pasta As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(pasta, "src", "Banco", "DB_Cliente.sql"))
+            pasta = Path.GetDirectoryName(pasta.TrimEnd("/"c))
+        Loop
+        Return pasta
+    End Function
+
+    ''' <summary>
+    ''' A new current folder holding an empty DB_Cliente.mdb made from its schema, opened as Main
+    ''' opens it; with licenca, a licence row for this machine stamped today (what a user who passed
+    ''' the licence check holds); with carga, the DB_Remoto.mdb of a carga downloaded by the
+    ''' program's own DownloadCarga.
+    ''' </summary>
+    Public Function NovaPasta(Optional ByVal licenca As Boolean = True, Optional ByVal carga As Boolean = True) As String
+        principal.ConexãoBD_Cliente.FechaConexao()
+        principal.ConexãoBD_Remoto.FechaConexao()
+        Dim pasta As String = Path.Combine(Path.GetTempPath(), "elnonix-testes", Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(pasta)
+        Executa("sqlite3 """ & Path.Combine(pasta, "DB_Cliente.mdb") & """ < """ & Path.Combine(Raiz, "src", "Banco", "DB_Cliente.sql") & """")
+        Directory.SetCurrentDirectory(pasta)
+        principal.DefiniIdiomaDoAPP2()
+        principal.Licenca = Nothing
+        Assert.True(principal.ConexãoBD_Cliente.Conecta(utlconexaoOle.Banco_Conectar.DB_Cliente))
+        principal.Info = funcoes.PegaInfoMaquina()
+        If licenca Then
+            Dim cmd = AtualizacaoWS.Command("insert into valbera_licenca(licenca, idmaquina, situacao, destroyer, tempodamaquina) values (?, ?, 'A', 'N', ?)", principal.ConexãoBD_Cliente.RetConexão)
+            cmd.Parameters.AddWithValue("?", LicencaTeste)
+            cmd.Parameters.AddWithValue("?", principal.Info.idmaquina)
+            cmd.Parameters.AddWithValue("?", Date.Now)
+            cmd.ExecuteNonQuery()
+            Assert.True(funcoes.LicençaExiste())
+            principal.Info.licença = principal.Licenca
+        End If
+        If carga Then
+            Dim Sinc As New Sincronizacao
+            Assert.True(Sinc.DownloadCarga(principal.WS.PegaCarga(principal.Licenca, principal.Info.idmaquina)(0)))
+            Assert.True(principal.ConexãoBD_Remoto.Conecta(utlconexaoOle.Banco_Conectar.DB_Remoto))
+        End If
+        Return pasta
+    End Function
+
+    ''' <summary>Answers the dialog that will be open after the pause, as a user would: keys sent to the display.</summary>
+    Public Sub Tecla(ByVal teclas As String, Optional ByVal segundos As Double = 3)
+        Process.Start("bash", "-c ""sleep " & segundos.ToString(Globalization.CultureInfo.InvariantCulture) & "; xdotool key " & teclas & """")
+    End Sub
+
+    Public Sub Executa(ByVal comando As String)
+        Dim p As Process = Process.Start(New ProcessStartInfo("bash", "-c """ & comando.Replace("""", "\""") & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+        Assert.Equal(0, p.ExitCode)
+    End Sub
+
+    ''' <summary>One value read from DB_Cliente.mdb or DB_Remoto.mdb through the program's OleDb path.</summary>
+    Public Function Valor(ByVal sql As String, Optional ByVal remoto As Boolean = False) As Object
+        Dim conexao As utlconexaoOle = If(remoto, principal.ConexãoBD_Remoto, principal.ConexãoBD_Cliente)
+        Return AtualizacaoWS.Command(sql, conexao.RetConexão).ExecuteScalar()
+    End Function
+
+End Module

@@ -1,0 +1,53 @@
+Imports System.Globalization
+Imports System.Threading
+
+' Job 1 (start) and the rules it rests on.
+<Collection("Programa")>
+Public Class InicioTests
+
+    <Fact>
+    Public Sub DefiniIdiomaDoAPP2_usa_formatos_pt_BR_e_RestauraIdiomadoAPP2_volta_ao_original()
+        Dim original As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Try
+            principal.DefiniIdiomaDoAPP2()
+            Assert.Equal(1234.5, CDbl("1.234,5"))
+            Assert.Equal("31/12/2026", New Date(2026, 12, 31).ToShortDateString)
+            principal.RestauraIdiomadoAPP2()
+            Assert.Equal(principal.culturaAtual.Name, Thread.CurrentThread.CurrentCulture.Name)
+        Finally
+            Thread.CurrentThread.CurrentCulture = original
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LicençaExiste_acha_a_licença_desta_maquina()
+        NovaPasta(licenca:=True, carga:=False)
+        principal.Licenca = Nothing
+        Assert.True(funcoes.LicençaExiste())
+        Assert.Equal(LicencaTeste, principal.Licenca)
+    End Sub
+
+    <Fact>
+    Public Sub Sem_licença_nem_brivomex_mdb_LicençaExiste_falha_e_apaga_DB_Remoto()
+        Dim pasta As String = NovaPasta(licenca:=False, carga:=False)
+        File.WriteAllText(Path.Combine(pasta, "DB_Remoto.mdb"), "")
+        Dim primeira As Boolean = False
+        Assert.False(funcoes.LicençaExiste(primeira))
+        Assert.False(primeira)
+        Assert.False(File.Exists(Path.Combine(pasta, "DB_Remoto.mdb")))
+    End Sub
+
+    <Fact>
+    Public Sub Licença_de_uma_versão_anterior_em_brivomex_mdb_é_trazida_para_DB_Cliente()
+        Dim pasta As String = NovaPasta(licenca:=False, carga:=False)
+        Dim bkp As String = Path.Combine(pasta, "brivomex.mdb")
+        Executa("sqlite3 """ & bkp & """ < """ & Path.Combine(Raiz, "src", "Banco", "DB_Cliente.sql") & """")
+        Executa("sqlite3 """ & bkp & """ ""insert into valbera_licenca values('LIC-ANTIGA', '" & principal.Info.idmaquina & "', 'A', 'N', null, null)""")
+        Dim primeira As Boolean = False
+        Assert.True(funcoes.LicençaExiste(primeira))
+        Assert.True(primeira)
+        Assert.Equal("LIC-ANTIGA", principal.Licenca)
+        Assert.Equal("LIC-ANTIGA", Valor("select licenca from valbera_licenca where idmaquina = '" & principal.Info.idmaquina & "'"))
+    End Sub
+
+End Class
