@@ -15,9 +15,9 @@ Public Class configuracao
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Dim endereço As Uri = Nothing
+        ' WS.Url takes only an absolute address.
         If Not Uri.TryCreate(txtWebservice.Text.Trim, UriKind.Absolute, endereço) Then
             MessageBox.Show("Informe um endereço de webservice válido.", principal.NomedoPrograma, MessageBoxButtons.OK, MessageBoxIcon.Information)
-            txtWebservice.Focus()
             Exit Sub
         End If
         Dim Dt As New DataTable

@@ -81,7 +81,11 @@ Public Class frmPedidosGerenciar
       Dim _dt As New DataTable
 
       _da.Fill(_dt)
+      ' Mono's DataGridView binds its designer columns only when its own DataSource is set, not when
+      ' the BindingSource's list changes, so the grid is let go while the list changes and bound again.
+      Me.dtgvPedidos.DataSource = Nothing
       Me.bsPedidos.DataSource = _dt
+      Me.dtgvPedidos.DataSource = Me.bsPedidos
 
       ' The current checkbox and date filter is reapplied after each reload, so syncing, editing
       ' or deleting keeps the user's filter.

@@ -14,7 +14,7 @@ Public Class frmSuporte
 
         Dim cdb As String = System.IO.Directory.GetCurrentDirectory() & "\DB_Cliente.mdb"
         Dim czcdb As String = System.IO.Directory.GetCurrentDirectory() & "\DB_Cliente.7z"
-        Dim clog As String = System.IO.Directory.GetCurrentDirectory() & "\erros.log"
+        Dim clog As String = System.IO.Directory.GetCurrentDirectory() & "\Erros.log"
         Dim clogzip As String = System.IO.Directory.GetCurrentDirectory() & "\erros.7z"
         Dim cloghtml As String = System.IO.Directory.GetCurrentDirectory() & "\log\" & Date.Now.ToString("dd-MM-yyyy") & ".html"
         ' The HTML log is that day's file under \log, but its archive is written to the working

@@ -8,7 +8,11 @@ Public Class frmTitulos
 
         ' Start with no client chosen, so all bills are listed.
         cboClientes.SelectedIndex = -1
+        ' Mono's DataGridView binds its designer columns only when its own DataSource is set, so it
+        ' is set again once bsTitulos holds the titles.
         bsTitulos.DataSource = titulos
+        dtgvPedidos.DataSource = Nothing
+        dtgvPedidos.DataSource = bsTitulos
         inicializado = True
         Dim formOQueVoceSabia As New frmVoceSabia
         formOQueVoceSabia.Carregar(Me.Name)

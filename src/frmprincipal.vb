@@ -217,7 +217,7 @@ Public Class frmprincipal
     ''' </summary>
     Private Sub frmprincipal_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Windows.Forms.Keys.F1 Then
-            btnSuporte.PerformClick()
+            btnSuporte.PerformButtonClick()
             Exit Sub
         ElseIf e.KeyCode = Windows.Forms.Keys.F4 Then
             btnSincronizar.PerformClick()
