@@ -51,9 +51,13 @@ Friend Module Ambiente
         Return pasta
     End Function
 
-    ''' <summary>Answers the dialog that will be open after the pause, as a user would: keys sent to the display.</summary>
-    Public Sub Tecla(ByVal teclas As String, Optional ByVal segundos As Double = 3)
-        Process.Start("bash", "-c ""sleep " & segundos.ToString(Globalization.CultureInfo.InvariantCulture) & "; xdotool key " & teclas & """")
+    ''' <summary>
+    ''' Answers the dialog that will be open after the pause, as a user would: keys sent to the
+    ''' display; with janela, once a window of that title is shown (the pause then counts from it).
+    ''' </summary>
+    Public Sub Tecla(ByVal teclas As String, Optional ByVal segundos As Double = 3, Optional ByVal janela As String = Nothing)
+        Dim espera As String = If(janela Is Nothing, "", "xdotool search --sync --onlyvisible --name '^" & janela & "$' >/dev/null; ")
+        Process.Start("bash", "-c """ & espera & "sleep " & segundos.ToString(Globalization.CultureInfo.InvariantCulture) & "; xdotool key " & teclas & """")
     End Sub
 
     Public Sub Executa(ByVal comando As String)

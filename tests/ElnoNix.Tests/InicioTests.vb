@@ -20,6 +20,18 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub Sem_licença_Main_mostra_a_recusa_e_termina_sem_gravar_licença()
+        NovaPasta(licenca:=False, carga:=False)
+        principal.ConexãoBD_Cliente.FechaConexao()
+        Tecla("Return", 1, "BrivoMex Client")
+        Tecla("Return Tab Return", 4, "BrivoMex Client")
+        principal.Main()
+        Assert.True(principal.ConexãoBD_Cliente.Conecta(utlconexaoOle.Banco_Conectar.DB_Cliente))
+        Assert.Equal(0L, Valor("select count(*) from valbera_licenca"))
+        Assert.Equal(0, Windows.Forms.Application.OpenForms.Count)
+    End Sub
+
+    <Fact>
     Public Sub LicençaExiste_acha_a_licença_desta_maquina()
         NovaPasta(licenca:=True, carga:=False)
         principal.Licenca = Nothing
