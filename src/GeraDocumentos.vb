@@ -61,7 +61,9 @@ Public Class GeraDocumentos
             'Salva o documento
             monitor.PdfDocument.Save(PDF_path)
             'Inicia o Visualizador
-            Process.Start(PDF_path)
+            ' Mono 6.8 does not pass a document to xdg-open (Process.Start(file) fails with "Access
+            ' denied"), so the file is handed to xdg-open, by its full path.
+            Process.Start("xdg-open", """" & Path.GetFullPath(PDF_path) & """")
             ' The function has no declared return type, so the Boolean comes back as Object. True
             ' is returned even when the order was not found and the PDF holds only its title.
             Return True

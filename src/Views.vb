@@ -82,7 +82,8 @@ Public Class views
                                                  "valbera_pedcab.cod_segmento,       " & _
                                                  "valbera_pedcab.cod_representante,       " & _
                                                  "valbera_pedcab.cod_prazo,       " & _
-                                                 "valbera_pedcab.observacoes  " & _
+                                                 "valbera_pedcab.observacoes,       " & _
+                                                 "valbera_pedcab.precocorrigido  " & _
                                            "FROM valbera_pedcab  " & _
                                            "LEFT JOIN (" & dpcv_peditens & ") as dpcv_peditens    " & _
                                              "ON (valbera_pedcab.cod_pedidope = dpcv_peditens.cod_pedidope)   " & _
@@ -104,7 +105,8 @@ Public Class views
                                                     "valbera_pedcab.cod_segmento,          " & _
                                                     "valbera_pedcab.cod_representante,          " & _
                                                     "valbera_pedcab.cod_prazo,          " & _
-                                                    "valbera_pedcab.observacoes"
+                                                    "valbera_pedcab.observacoes,          " & _
+                                                    "valbera_pedcab.precocorrigido"
 
     ''' <summary>
     ''' Same head totals as dpcv_pedidos, built for display, with two differences. totaldesconto

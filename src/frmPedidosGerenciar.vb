@@ -95,10 +95,9 @@ Public Class frmPedidosGerenciar
    Private Sub Filtrar()
       Dim _filtro As String = String.Empty
       Dim _fil_razaosocial As String = " and cod_cliente = "
-      ' Both date bounds are inserted as ToShortDateString text. They are compared as text against
-      ' dtabertura, which CarregaPedidos builds as 'DD/MM/YYYY' text, so the two layouts have to
-      ' match.
-      Dim _fil_dt As String = " and dtabertura >= '_inicial' and dtabertura <= '_final'"
+      ' Both date bounds are inserted as ToShortDateString text. dtabertura, which CarregaPedidos
+      ' builds as 'DD/MM/YYYY' text, is converted to a date, so the bounds compare as dates.
+      Dim _fil_dt As String = " and Convert(dtabertura, 'System.DateTime') >= '_inicial' and Convert(dtabertura, 'System.DateTime') <= '_final'"
       ' If both Editando and Finalizados are checked, "is null" and "is not null" are ANDed
       ' together, so the grid shows no rows.
       Dim _fil_abertos As String = " and data_fechamento is null"

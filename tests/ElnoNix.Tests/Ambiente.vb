@@ -24,6 +24,9 @@ Friend Module Ambiente
     ''' program's own DownloadCarga.
     ''' </summary>
     Public Function NovaPasta(Optional ByVal licenca As Boolean = True, Optional ByVal carga As Boolean = True) As String
+        ' Handles what an earlier test left queued, e.g. the quit of an Application.Exit with no loop
+        ' running, which would otherwise close this test's first dialog at once.
+        Windows.Forms.Application.DoEvents()
         principal.ConexãoBD_Cliente.FechaConexao()
         principal.ConexãoBD_Remoto.FechaConexao()
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "elnonix-testes", Guid.NewGuid.ToString("N"))
