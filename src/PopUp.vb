@@ -46,12 +46,12 @@ Public Class PopUp
             End If
             ' Example: a 1203 x 578 form and an 800 x 400 image give X = 601.5 - 400 = 201.5 and Y
             ' = 289 + 200 = 489.
-            X = (Me.Width / 2) - (Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\imagens\pu\" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D")).Size.Width / 2)
-            Y = (Me.Height / 2) + (Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "\imagens\pu\" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D")).Size.Height / 2)
+            X = (Me.Width / 2) - (Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/imagens/pu/" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D")).Size.Width / 2)
+            Y = (Me.Height / 2) + (Image.FromFile(My.Computer.FileSystem.CurrentDirectory & "/imagens/pu/" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D")).Size.Height / 2)
 
 
             If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.CurrentDirectory & "\imagens\pu\" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D")) Then
-                PictureBox1.Load(My.Computer.FileSystem.CurrentDirectory & "\imagens\pu\" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D"))
+                PictureBox1.Load(My.Computer.FileSystem.CurrentDirectory & "/imagens/pu/" & funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D"))
             Else
                 funcoes.Carta_Nautica("AN", "PU", funcoes.Criptografa(dt_marketing.Rows(0)("imagem").ToString, "D"))
             End If
@@ -127,7 +127,8 @@ Public Class PopUp
         funcoes.Carta_Nautica("CL", "PU", sender.Links(0).LinkData)
         Dim alvo As String = Convert.ToString(sender.Links(0).LinkData)
         If EnderecoWeb(alvo) Then
-            System.Diagnostics.Process.Start(alvo)
+            ' Mono 6.8's Process.Start(url) no longer reaches xdg-open, so the link goes to it directly.
+            System.Diagnostics.Process.Start("xdg-open", """" & alvo & """")
         End If
     End Sub
 

@@ -238,7 +238,10 @@ Public Class frmprincipal
     Private Sub NotasDeVersãoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotasDeVersãoToolStripMenuItem.Click
         Try
             Dim vnomedoaqui As String = "v" & My.Application.Info.Version.ToString & ".pdf"
-            System.Diagnostics.Process.Start(vnomedoaqui)
+            ' Mono 6.8's Process.Start(file) no longer reaches xdg-open, which is called directly; it
+            ' does not fail on a missing file as Process.Start(file) does, hence the check.
+            If Not IO.File.Exists(vnomedoaqui) Then Throw New IO.FileNotFoundException(vnomedoaqui)
+            System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.GetFullPath(vnomedoaqui) & """")
 
         Catch ex As Exception
 

@@ -27,7 +27,8 @@ Module funcoes
             Dim textoCodigo As String
             textoCodigo = "*" + Valor + "*"
             Dim fonteCodigo As Font
-            Dim allFonts As PrivateFontCollection = New PrivateFontCollection()
+            ' Static: the label keeps drawing with this font, so its collection must outlive the call.
+            Static allFonts As PrivateFontCollection = New PrivateFontCollection()
 
             allFonts.AddFontFile(Directory.GetCurrentDirectory() & "\FRE3OF9X.TTF")
             'Criando fonteFamily
@@ -519,7 +520,7 @@ Module funcoes
 
                     If (Funcoes.Criptografa(TabelaDados.Rows(0).Item("ARQUIVO").ToString.ToUpper, "d").Substring(Funcoes.Criptografa(TabelaDados.Rows(0).Item("ARQUIVO").ToString.ToUpper, "d").Length - 3, 3)) = "JPG" Then
                         frmprincipal.wbfuncojpg.Visible = True
-                        frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "\imagens\fu\" & Funcoes.Criptografa(TabelaDados.Rows(0).Item("arquivo").ToString, "D"))
+                        frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "/imagens/fu/" & Funcoes.Criptografa(TabelaDados.Rows(0).Item("arquivo").ToString, "D"))
 
                     Else
 
@@ -528,7 +529,7 @@ Module funcoes
 
                 Else
                     Try
-                        frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "\Fundo_Padrão.jpg")
+                        frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "/Fundo_Padrão.jpg")
                         frmprincipal.wbfuncojpg.Visible = True
                     Catch ex As Exception
                         Funcoes.LogErro("Erro ao carregar papael de parede padrão")
@@ -538,7 +539,7 @@ Module funcoes
                 End If
             Else
                 Try
-                    frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "\Fundo_Padrão.jpg")
+                    frmprincipal.wbfuncojpg.Load(My.Computer.FileSystem.CurrentDirectory & "/Fundo_Padrão.jpg")
                     frmprincipal.wbfuncojpg.Visible = True
 
                 Catch ex As Exception
