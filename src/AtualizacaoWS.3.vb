@@ -470,7 +470,7 @@ Partial Module AtualizacaoWS
                 cmd3.ExecuteNonQuery()
                 DefiniIdiomaDoAPP2()
 
-                If My.Computer.FileSystem.FileExists(Criptografa(Server.Tables(0).Rows(0).Item("server1").ToString, "D") & "/imagens/sp/" & Criptografa(dsMarketing.Tables(0).Rows(x).Item("imagem").ToString, "D")) Then
+                If Not My.Computer.FileSystem.FileExists(Criptografa(Server.Tables(0).Rows(0).Item("server1").ToString, "D") & "/imagens/sp/" & Criptografa(dsMarketing.Tables(0).Rows(x).Item("imagem").ToString, "D")) Then
                     Dim DestinoSP As String = CaminhoNaPasta(My.Application.Info.DirectoryPath + "\imagens\sp\", Criptografa(dsMarketing.Tables(0).Rows(x).Item("imagem").ToString, "D"))
                     If DestinoSP IsNot Nothing Then
                         ' Unlike the FU download, this one shows the progress dialog, uses a 500

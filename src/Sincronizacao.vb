@@ -200,6 +200,7 @@ Public Class Sincronizacao
                                 Sinc = True
                             Else
                                 SplashSincronizacao.AlteraSplashMensagem(1, "Efetuando download de cargas: Erro", 1)
+                                Falha = True
                                 Threading.Thread.Sleep(1000)
                             End If
                             '''  Finalizar atualização

@@ -18,6 +18,7 @@ Public Class frmprincipal
 
         Dim frmsinc As New Sincronizacao
         frmsinc.IniciaSincronizacao()
+        tmRetorno.Enabled = pedidotransmitir
         funcoes.Marketing_Lateral_Fundo(True)
         Me.Visible = True
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default

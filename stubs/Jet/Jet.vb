@@ -7,7 +7,8 @@
 ' - Text written into INTEGER, REAL/DOUBLE and DATETIME columns is converted as Jet converts it:
 '   numbers with a decimal comma or point, dates in the forms the program writes; dates are stored
 '   as 'yyyy-MM-dd[ HH:mm:ss]', so they compare and sort as dates and a Fill returns DateTime. Text
-'   that is no number or date fails as in Jet. Done by TEMP triggers made when a connection opens.
+'   that is no number or date fails as in Jet, but empty text becomes Null, as the program's
+'   "cod_pedido=''" resets rely on. Done by TEMP triggers made when a connection opens.
 ' - A duplicate key fails with Jet's message, which AtualizacaoWS.AtualizaBD looks for.
 ' Text compares case-insensitively through the schema's TEXT COLLATE NOCASE columns.
 Imports System.Globalization
@@ -206,6 +207,7 @@ Namespace Global.System.Data.OleDb
 
             Public Overrides Function Invoke(ByVal args() As Object) As Object
                 If Not TypeOf args(0) Is String Then Return args(0)
+                If CStr(args(0)).Trim = "" Then Return DBNull.Value
                 Dim valor As Object = Converte(CStr(args(0)), CStr(args(1)))
                 If valor Is Nothing Then Return New ArgumentException("jet_valor")
                 Return valor

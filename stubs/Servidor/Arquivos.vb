@@ -1,5 +1,5 @@
 ' Stand-in for the back end's file hosts (not the real ones): SERVER1 (http://host:8002/arquivos:
-' cargas/TestedeConexao.7z, the cargas PegaCarga builds, imagens/pu, imagens/fu, versoes) and the
+' cargas/TestedeConexao.7z, the cargas PegaCarga builds, imagens/pu, imagens/sp, imagens/fu, versoes) and the
 ' photo host images.example (catalogo/<code>.zip, a password zip as funcoes.DescompactarImagem reads
 ' it). Images are drawn at start from the seed rows; nothing binary is kept in the repository.
 Imports System.Drawing
@@ -12,7 +12,7 @@ Module Arquivos
     Public Sub Prepara()
         ' The site is made anew at every start, as the database is.
         If Directory.Exists(PastaSite) Then Directory.Delete(PastaSite, True)
-        For Each Pasta As String In {"arquivos/cargas", "arquivos/imagens/pu", "arquivos/imagens/fu", "arquivos/versoes", "catalogo"}
+        For Each Pasta As String In {"arquivos/cargas", "arquivos/imagens/pu", "arquivos/imagens/sp", "arquivos/imagens/fu", "arquivos/versoes", "catalogo"}
             Directory.CreateDirectory(Path.Combine(PastaSite, Pasta))
         Next
         ' The FTP server (pyftpdlib) serves <data>/ftp; the program uploads into suporte/ there.
@@ -24,8 +24,9 @@ Module Arquivos
         Empacota(Path.Combine(PastaSite, "arquivos/cargas/TestedeConexao.7z"), Teste)
         File.Delete(Teste)
 
-        For Each Linha As DataRow In Banco.Tabela("pu", "select m.descricao, s.imagem from valbera_marketing m, valbera_marketingsppu s where m.cod_marketing = s.cod_marketing and s.imagem <> ''").Rows
-            Desenha(Path.Combine(PastaSite, "arquivos/imagens/pu", Linha("imagem")), Linha("descricao"), 480, 320)
+        ' PU images under imagens/pu, SP images under imagens/sp.
+        For Each Linha As DataRow In Banco.Tabela("pu", "select m.descricao, s.imagem, lower(s.tipo) as pasta from valbera_marketing m, valbera_marketingsppu s where m.cod_marketing = s.cod_marketing and s.imagem <> ''").Rows
+            Desenha(Path.Combine(PastaSite, "arquivos/imagens", Linha("pasta"), Linha("imagem")), Linha("descricao"), 480, 320)
         Next
         For Each Linha As DataRow In Banco.Tabela("fu", "select m.descricao, f.arquivo from valbera_marketing m, valbera_marketingfu f where m.cod_marketing = f.cod_marketing and f.arquivo <> ''").Rows
             Desenha(Path.Combine(PastaSite, "arquivos/imagens/fu", Linha("arquivo")), Linha("descricao"), 800, 600)

@@ -330,7 +330,7 @@ Module Metodos
     Private Function Pedido_Retorno(ByVal Licenca As String) As DataSet
         Return Banco.Conjunto(
             Banco.Tabela("Pedidos", "select p.licenca, p.cod_pedido, p.cod_pedidope, p.cod_maquina, p.cod_cliente, strftime('%Y-%m-%d %H:%M:%S', p.data_retorno) as data_retorno," &
-                         " p.situacao_pedido, coalesce(s.descricao, '') as situacao_pedido_descricao, coalesce(cast(p.notafiscal as text), '') as notafiscal, coalesce(cast(p.serienf as text), '') as serienf" &
+                         " p.situacao_pedido, coalesce(s.descricao, '') as situacao_pedido_descricao, p.notafiscal, p.serienf" &
                          " from srv_pedidos p left join valbera_statuspedido s on s.status = p.situacao_pedido" &
                          " where p.licenca = ? and p.data_retorno is not null order by p.cod_pedido", Licenca),
             Banco.Tabela("Itens", "select p.cod_pedido, p.cod_pedidope, p.cod_cliente, i.cod_produto, p.cod_maquina, coalesce(i.qtd_atendida, 0) as qtd_atendida," &

@@ -7,7 +7,7 @@ INSERT INTO valbera_cliente VALUES
   (1001, 'Mercado Bom Preço Ltda', 'Bom Preço', '01310-000', 'Bela Vista', 'São Paulo', 'SP', '12.345.678/0001-90', '111.222.333.444', '(11) 3333-1001', 'J', 'MERCADO', 15000, 'A-1001', '2030-12-31', 'A', 'Av. Paulista, 1000', 'N', 0),
   (1002, 'Farmácia Saúde Total Ltda', 'Saúde Total', '13010-000', 'Centro', 'Campinas', 'SP', '23.456.789/0001-01', '222.333.444.555', '(19) 3333-1002', 'J', 'FARMACIA', 8000, 'A-1002', '2030-12-31', 'A', 'Rua Barão de Jaguara, 250', 'N', 0),
   (1003, 'Atacadão do Vale Comércio S.A.', 'Atacadão do Vale', '12200-000', 'Jardim Satélite', 'São José dos Campos', 'SP', '34.567.890/0001-12', '333.444.555.666', '(12) 3333-1003', 'J', 'ATACADO', 50000, 'A-1003', '2030-12-31', 'A', 'Rod. Presidente Dutra, km 150', 'N', 0.02),
-  (1004, 'Empório Curitibano Ltda', 'Empório Curitibano', '80010-000', 'Centro', 'Curitiba', 'PR', '45.678.901/0001-23', '444.555.666.777', '(41) 3333-1004', 'J', 'MERCADO', 12000, 'A-1004', '2030-12-31', 'A', 'Rua XV de Novembro, 700', 'N', 0);
+  (1004, 'Empório Curitibano Ltda', 'Empório Curitibano', '80010-000', 'Centro', 'Curitiba', 'PR', '45.678.901/0001-23', '444.555.666.777', '(41) 3333-1004', 'J', 'MERCADO', 12000, 'A-1004', '2030-12-31', 'A', 'Rua XV de Novembro, 700', 'S', 0);
 INSERT INTO valbera_clienterep VALUES (1001, 501, 10, 'A'), (1002, 501, 10, 'A'), (1003, 502, 20, 'A'), (1004, 502, 10, 'A');
 INSERT INTO valbera_tabelapreco VALUES (1, 'Tabela Varejo Norte', 'A', 1), (2, 'Tabela Atacado Norte', 'A', 1), (3, 'Tabela Varejo Sul', 'A', 2);
 INSERT INTO valbera_tabprecocliente VALUES (1, 1001, 'S', 'A'), (2, 1001, 'N', 'A'), (1, 1002, 'S', 'A'), (2, 1003, 'S', 'A'), (3, 1004, 'S', 'A'), (3, 1001, 'N', 'A');
@@ -55,7 +55,9 @@ INSERT INTO valbera_st VALUES
   (1, 1, 2008, 8.0, 'A', 18, 40, 'S', 3, 'SP', 'B', 0, 12, 0, 'N', 0, 18, 0),
   (2, 3, 2004, 11.0, 'A', 0, 0, 'N', 1, 'PR', 'B', 40, 12, 10, 'S', 12, 18, 0);
 INSERT INTO valbera_aplicarst VALUES (1, 'SP', 'B'), (2, 'PR', 'B');
--- Combos (casadinhas): 1 for every client, 2 only for client 1002.
+-- ST per client: 1002 is exempt from the soda's ST on table 1 (its own row takes the place of the table's rule).
+INSERT INTO valbera_stcliente VALUES (2004, 1002, 1, 0, 'A');
+-- Combos (casadinhas): 1 for every client, 2 only for client 1002; client 1004 takes no combos (bloqbonifprod 'S').
 INSERT INTO valbera_casadinha VALUES (1, 'Q', 'A', 'T'), (2, 'Q', 'A', 'S');
 INSERT INTO valbera_casadinhaempresa VALUES (1, 1, 'A', 10), (2, 1, 'A', 10);
 INSERT INTO valbera_casadinhapro VALUES (2004, 6, 1, 5, 0, 'S', '2020-01-01', '2099-12-31', 'A'), (2001, 6, 1, 5, 0, 'S', '2020-01-01', '2099-12-31', 'A'),
@@ -89,7 +91,7 @@ INSERT INTO valbera_marketinglapu VALUES (1, 'Meta de junho: 120 pedidos. Faltam
 INSERT INTO valbera_marketingsppu VALUES
   (3, 'lancamento_cafe.png', 'Ver produto', 'Tabela de preços', '', 'http://127.0.0.1:8002/arquivos/imagens/pu/lancamento_cafe.png', 'http://127.0.0.1:8002/arquivos/imagens/pu/higiene.png', '', 'PU'),
   (4, 'higiene.png', 'Ver campanha', '', '', 'http://127.0.0.1:8002/arquivos/imagens/pu/higiene.png', '', '', 'PU'),
-  (6, 'oferta_agua.png', 'Ver oferta', '', '', 'http://127.0.0.1:8002/arquivos/imagens/pu/oferta_agua.png', '', '', 'SP');
+  (6, 'oferta_agua.png', 'Ver oferta', '', '', 'http://127.0.0.1:8002/arquivos/imagens/sp/oferta_agua.png', '', '', 'SP');
 INSERT INTO valbera_marketingfu VALUES (5, 'fundo_campanha.jpg');
 
 -- The server's own tables.

@@ -49,6 +49,7 @@ Friend Module Ambiente
         If carga Then
             Dim Sinc As New Sincronizacao
             Assert.True(Sinc.DownloadCarga(principal.WS.PegaCarga(principal.Licenca, principal.Info.idmaquina)(0)))
+            Sinc.SplashSincronizacao.Dispose()
             Assert.True(principal.ConexãoBD_Remoto.Conecta(utlconexaoOle.Banco_Conectar.DB_Remoto))
         End If
         Return pasta
