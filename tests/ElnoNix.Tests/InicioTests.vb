@@ -32,6 +32,34 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub Com_licença_e_carga_Main_abre_a_janela_principal_e_F12_encerra()
+        NovaPasta()
+        ' This test's data: tips off and no pop-up campaign, so the main window is the only window.
+        AtualizacaoWS.Command("insert into valbera_config(statusvcsabia) values ('I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
+        AtualizacaoWS.Command("update valbera_marketing set status = 'I' where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
+        principal.ConexãoBD_Cliente.FechaConexao()
+        principal.ConexãoBD_Remoto.FechaConexao()
+        Dim rodape As String = Nothing
+        Dim relogio As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler relogio.Tick, Sub()
+                                     For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                         If TypeOf f Is frmprincipal AndAlso f.Visible Then
+                                             Dim janela As frmprincipal = f
+                                             rodape = janela.lblIDmaquina.Text & "|" & janela.LblLicença.Text & "|" & janela.lblVersão.Text
+                                             relogio.Stop()
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        relogio.Start()
+        Tecla("F12", 2, "BrivoMex Client")
+        principal.Main()
+        relogio.Dispose()
+        Assert.Equal("Id da Maquina: " & principal.Info.idmaquina & "| Licença Ativa: " & LicencaTeste & "|Versão: " & GetType(principal).Assembly.GetName().Version.ToString, rodape)
+        Assert.Equal(0, Windows.Forms.Application.OpenForms.Count)
+    End Sub
+
+    <Fact>
     Public Sub LicençaExiste_acha_a_licença_desta_maquina()
         NovaPasta(licenca:=True, carga:=False)
         principal.Licenca = Nothing
