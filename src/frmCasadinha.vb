@@ -9,8 +9,9 @@ Public Class frmCasadinha
             ' If this query returns any row, the function returns False without looking up
             ' promotions and leaves Cod_bonif unchanged. If the query throws, the table stays
             ' empty and the lookup goes ahead.
-            Dim cmdtemp As String = "select c.bloqbonifprod from valbera_cliente c where c.cod_cliente = 33337 and c.bloqbonifprod = 'S'"
+            Dim cmdtemp As String = "select c.bloqbonifprod from valbera_cliente c where c.cod_cliente = @cod_cliente and c.bloqbonifprod = 'S'"
             Dim datemp As OleDb.OleDbDataAdapter = AtualizacaoWS.DataAdapter(cmdtemp, principal.ConexãoBD_Remoto.RetConexão)
+            datemp.SelectCommand.Parameters.AddWithValue("@cod_cliente", Cod_Cliente)
             datemp.Fill(dtteste)
         Catch ex As Exception
 
@@ -21,7 +22,7 @@ Public Class frmCasadinha
             ' A promotion matches only if it also has at least one reward item whose product and
             ' packaging exist in valbera_prodembalagem and valbera_produtos. tp_cliente 'T' opens it to
             ' every customer. Any other value requires a valbera_casadinhacli row for @cod_cliente.
-            Dim cmdstr As String = "select pro.* as qtde" & vbCrLf & _
+            Dim cmdstr As String = "select pro.*" & vbCrLf & _
                   "  from valbera_casadinha        c," & vbCrLf & _
                   "       valbera_casadinhaempresa e," & vbCrLf & _
                   "       valbera_casadinhapro     pro," & vbCrLf & _

@@ -96,7 +96,8 @@ Public Class frmPedFotoProduto
             End If
         End If
 
-        pbImagemProduto.Load(pathimg)
+        ' The picture is read by native code, which under Mono takes "\" as part of a file name.
+        pbImagemProduto.Load(pathimg.Replace("\", IO.Path.DirectorySeparatorChar))
 
         Dim i As Object = pbImagemProduto.Width
         Dim g As Object = pbImagemProduto.Height

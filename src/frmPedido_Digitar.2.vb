@@ -27,7 +27,13 @@ Partial Public Class frmPedido_Digitar
         ElseIf btnPesquisarContendo.Checked = True Then
             btnPesquisar.ToolTipText = btnPesquisarContendo.ToolTipText
         End If
+    End Sub
 
+    ''' <summary>
+    ''' The tips open once the form is on screen: a dialog opened from Load, before the form's first
+    ''' layout, leaves the form unpainted under Mono.
+    ''' </summary>
+    Private Sub Pedido_Digitar_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Dim frm As New frmVoceSabia
         frm.Carregar(Me.Name)
     End Sub
@@ -195,6 +201,7 @@ Partial Public Class frmPedido_Digitar
 
             SplashTelaPedido.Fechar()
             ShowDialog()
+            Dispose()
         End If
     End Sub
 

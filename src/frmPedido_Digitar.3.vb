@@ -169,7 +169,8 @@ Partial Public Class frmPedido_Digitar
             da.Fill(dt)
 
             ' Index 0 is the "all" entry, selected below. A failure partway leaves the items added
-            ' so far.
+            ' so far. A change of header loads the list again, so the previous items go first.
+            cboCategorias.Items.Clear()
             cboCategorias.Items.Add("Todas as Categorias")
 
             For linha As Integer = 0 To dt.Rows.Count - 1
@@ -198,12 +199,11 @@ Partial Public Class frmPedido_Digitar
 
             da = New OleDbDataAdapter(sql, ConexãoBD_Remoto.RetConexão)
             da.Fill(dt)
-            ' DisplayMember and ValueMember are set after binding, so the combo shows names and
-            ' yields cod_fornec.
-            cboFornecedores.ComboBox.DataSource = dt
-
+            ' DisplayMember and ValueMember are set before binding, so the combo shows names and
+            ' yields cod_fornec even in a change event raised by the binding itself.
             cboFornecedores.ComboBox.DisplayMember = "fantasia_fornec"
             cboFornecedores.ComboBox.ValueMember = "cod_fornec"
+            cboFornecedores.ComboBox.DataSource = dt
             cboFornecedores.BackColor = SystemColors.Info
         Catch ex As Exception
             funcoes.LogErro("Erro ao carregar Fornecedores. Erro: " & ex.Message)
@@ -349,12 +349,14 @@ Partial Public Class frmPedido_Digitar
                 tbprod.Columns.Add("precofaturar")
             End If
 
+            ' A number, so the filters' "qtd_solicitada > 0" compares numbers (a text column raises
+            ' an error there as soon as a quantity is typed).
             If Not tbprod.Columns.Contains("qtd_solicitada") Then
-                tbprod.Columns.Add("qtd_solicitada")
+                tbprod.Columns.Add("qtd_solicitada", GetType(Integer))
 
             Else
                 tbprod.Columns.Remove("qtd_solicitada")
-                tbprod.Columns.Add("qtd_solicitada")
+                tbprod.Columns.Add("qtd_solicitada", GetType(Integer))
             End If
 
             If Not tbprod.Columns.Contains("descprogressivo") Then

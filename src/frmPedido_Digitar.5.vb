@@ -15,7 +15,7 @@ Partial Public Class frmPedido_Digitar
         Dim res As DataRow
         res = Sclitb.Rows.Find(valor)
         If Not res Is Nothing Then
-            retorno.cod_cliente = res("cliente")
+            retorno.cod_cliente = res("cod_cliente")
             retorno.cod_tabela = res("cod_tabela")
             retorno.cod_produto = res("cod_produto")
             retorno.percentual = res("percentual")

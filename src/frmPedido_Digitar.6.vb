@@ -44,7 +44,7 @@ Partial Public Class frmPedido_Digitar
                         PulaLinha = False
                         principal.RestauraIdiomadoAPP2()
 
-                        Dim comm As OleDbCommand = ComandoComParametros("delete from valbera_peditem Where cod_pedidope = ? and cod_produto = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value))
+                        Dim comm As OleDbCommand = ComandoComParametros("delete from valbera_peditem Where cod_pedidope = ? and cod_produto = ? and qtd_embvenda = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value), dtgvProdutos.Rows(e.RowIndex).Cells("qtd_embvenda").Value)
                         comm.ExecuteNonQuery()
                         principal.DefiniIdiomaDoAPP2()
 
@@ -61,7 +61,7 @@ Partial Public Class frmPedido_Digitar
                         Dim SQL_AlterData As String = "update valbera_pedcab set data_altecacao = ? where cod_pedidope = ?"
                         Dim dsVer As New DataTable
                         principal.DefiniIdiomaDoAPP2()
-                        Dim commVer As OleDbCommand = ComandoComParametros("select * from valbera_peditem Where cod_pedidope = ? and cod_produto = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value))
+                        Dim commVer As OleDbCommand = ComandoComParametros("select * from valbera_peditem Where cod_pedidope = ? and cod_produto = ? and qtd_embvenda = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value), dtgvProdutos.Rows(e.RowIndex).Cells("qtd_embvenda").Value)
                         Dim daVer As New OleDbDataAdapter(commVer)
                         daVer.Fill(dsVer)
                         Dim fdp As New frmDescProgress
@@ -79,12 +79,12 @@ Partial Public Class frmPedido_Digitar
 
                         principal.RestauraIdiomadoAPP2()
 
-                        ' Order number plus product code identifies the item. An existing row is
-                        ' updated, otherwise a new one is inserted.
+                        ' Order number, product code and package size identify the item. An
+                        ' existing row is updated, otherwise a new one is inserted.
                         If dsVer.Rows.Count > 0 Then
                             'Update
-                            Query = "Update valbera_peditem set qtd_solicitada = ?,  desconto = ? Where cod_pedidope = ? and cod_produto = ?"
-                            Valores = New Object() {CInt(e.Value), CStr(Desconto), CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value)}
+                            Query = "Update valbera_peditem set qtd_solicitada = ?,  desconto = ? Where cod_pedidope = ? and cod_produto = ? and qtd_embvenda = ?"
+                            Valores = New Object() {CInt(e.Value), CStr(Desconto), CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value), dtgvProdutos.Rows(e.RowIndex).Cells("qtd_embvenda").Value}
                         Else
                             'Insert
                             Query = "insert into valbera_peditem values(?, ?, ?, ?, ?, ?, ?, ?, 0 , ?, ?, ?, ?, '', '', '', ?, ?, ?, 'S')"
@@ -134,7 +134,7 @@ Partial Public Class frmPedido_Digitar
                         End If
                         principal.RestauraIdiomadoAPP2()
 
-                        Dim comm As OleDbCommand = ComandoComParametros("delete from valbera_peditem Where cod_pedidope = ? and cod_produto = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value))
+                        Dim comm As OleDbCommand = ComandoComParametros("delete from valbera_peditem Where cod_pedidope = ? and cod_produto = ? and qtd_embvenda = ?", CInt(txtPedido.Text), CInt(dtgvProdutos.Rows(e.RowIndex).Cells("cod_produto").Value), dtgvProdutos.Rows(e.RowIndex).Cells("qtd_embvenda").Value)
                         comm.ExecuteNonQuery()
                         ' After the delete the cell shows 0, so the row stays in the grid but has
                         ' no item behind it.

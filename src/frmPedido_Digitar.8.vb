@@ -61,6 +61,7 @@ Partial Public Class frmPedido_Digitar
         linha.ForeColor = Color.Black
         linha.SelectionBackColor = Color.LightGreen
         linha.SelectionForeColor = Color.Green
+        linha.Font = dtgvProdutos.Font
         Return linha
     End Function
 
@@ -70,6 +71,7 @@ Partial Public Class frmPedido_Digitar
         linha.ForeColor = Color.Black
         linha.SelectionBackColor = Color.OrangeRed
         linha.SelectionForeColor = Color.DarkRed
+        linha.Font = dtgvProdutos.Font
         Return linha
     End Function
 
@@ -79,6 +81,7 @@ Partial Public Class frmPedido_Digitar
         estilo.ForeColor = System.Drawing.SystemColors.ControlText
         estilo.SelectionBackColor = System.Drawing.SystemColors.Highlight
         estilo.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        estilo.Font = dtgvProdutos.Font
         Return estilo
     End Function
 
@@ -114,8 +117,10 @@ Partial Public Class frmPedido_Digitar
 
     Private Sub bgwCarregarProdutos_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwCarregarProdutos.RunWorkerCompleted
         SplashTelaPedido.Fechar()
-        ' The splash closes first. ShowDialog then blocks until this form is closed.
+        ' The splash closes first. ShowDialog then blocks until this form is closed; a closed dialog
+        ' stays undisposed, and under Mono one left so makes the program fail when it ends.
         Me.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private SplashTelaPedido As New frmSplash
@@ -125,6 +130,11 @@ Partial Public Class frmPedido_Digitar
 
     Private Sub dtgvProdutos_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgvProdutos.CellValueChanged
         Try
+            If e.ColumnIndex = Me.qtde.Index And QtdeDigitada Then
+                QtdeDigitada = False
+                Me.dtgvProdutos_CellParsing(Nothing, New DataGridViewCellParsingEventArgs(e.RowIndex, e.ColumnIndex, Convert.ToString(Me.dtgvProdutos.Rows(e.RowIndex).Cells(e.ColumnIndex).Value), Nothing, Nothing))
+                NumeroDaLinha = -1
+            End If
             ' Quantities longer than four characters are reset to "0" and then passed through the
             ' CellParsing handler, as a typed value would be. Writing "0" raises this event again,
             ' but its length is 1, so it does not repeat.
@@ -137,5 +147,18 @@ Partial Public Class frmPedido_Digitar
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Mono commits an edited cell without raising CellParsing: a quantity typed there (a text that
+    ''' differs from the cell's) is noted here, and CellValueChanged parses it once committed, as
+    ''' Windows parses it during the commit. NumeroDaLinha then goes back to -1 even after an empty
+    ''' entry, because under Mono selecting that row while the grid reloads its rows (a filter)
+    ''' leaves the grid detached from its list.
+    ''' </summary>
+    Private Sub dtgvProdutos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles dtgvProdutos.CellValidating
+        QtdeDigitada = Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.ColumnIndex = qtde.Index AndAlso Convert.ToString(e.FormattedValue) <> Convert.ToString(dtgvProdutos.Rows(e.RowIndex).Cells(e.ColumnIndex).FormattedValue)
+    End Sub
+
+    Private QtdeDigitada As Boolean = False
 
 End Class

@@ -41,7 +41,9 @@ Public Class frmSelecionaInformações
         ' Same -1 step as in PegaParametros, so the handler runs even when the saved client is at
         ' index 0.
         cboCliente.SelectedIndex = -1
-        cboCliente.SelectedValue = selecionado.CLienteSelecionado
+        ' The saved codes are text and the combos hold numbers: under Mono SelectedValue finds a
+        ' number only when given the same type, so each saved code is passed as CLng.
+        cboCliente.SelectedValue = CLng(selecionado.CLienteSelecionado)
 
         Me.ShowDialog()
 
@@ -151,7 +153,7 @@ Public Class frmSelecionaInformações
             cboTabela.SelectedIndex = -1
 
             If AlterandoDados Then
-                cboTabela.SelectedValue = selecionado.TabelaSelecionada
+                cboTabela.SelectedValue = CLng(selecionado.TabelaSelecionada)
                 ' In restore mode a single row is not auto-selected, only locked. The saved value
                 ' has to match it.
                 If dtTabela.Rows.Count = 1 Then
@@ -177,7 +179,7 @@ Public Class frmSelecionaInformações
             cboSegmentos.SelectedIndex = -1
 
             If AlterandoDados Then
-                cboSegmentos.SelectedValue = selecionado.SegmentoSelecionado
+                cboSegmentos.SelectedValue = CLng(selecionado.SegmentoSelecionado)
                 If dtSegmento.Rows.Count = 1 Then
                     cboSegmentos.Enabled = False
                 Else
@@ -225,7 +227,7 @@ Public Class frmSelecionaInformações
             cboFormadePagamento.SelectedIndex = -1
 
             If AlterandoDados Then
-                cboFormadePagamento.SelectedValue = selecionado.FormaSelecionada
+                cboFormadePagamento.SelectedValue = CLng(selecionado.FormaSelecionada)
 
                 If dt.Rows.Count = 1 Then
                     cboFormadePagamento.Enabled = False
@@ -347,7 +349,7 @@ Public Class frmSelecionaInformações
             cboCondiçãodePagamento.SelectedIndex = -1
 
             If AlterandoDados Then
-                cboCondiçãodePagamento.SelectedValue = selecionado.CondiçãoSelecionada
+                cboCondiçãodePagamento.SelectedValue = CLng(selecionado.CondiçãoSelecionada)
 
                 If dt.Rows.Count = 1 Then
                     cboCondiçãodePagamento.Enabled = False
