@@ -24,6 +24,13 @@ Friend Module Ambiente
     ''' program's own DownloadCarga.
     ''' </summary>
     Public Function NovaPasta(Optional ByVal licenca As Boolean = True, Optional ByVal carga As Boolean = True) As String
+        For Each relogio As Windows.Forms.Timer In Relogios
+            relogio.Dispose()
+        Next
+        Relogios.Clear()
+        For Each janela As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
+            janela.Dispose()
+        Next
         ' Handles what an earlier test left queued, e.g. the quit of an Application.Exit with no loop
         ' running, which would otherwise close this test's first dialog at once.
         Windows.Forms.Application.DoEvents()
@@ -54,6 +61,40 @@ Friend Module Ambiente
         End If
         Return pasta
     End Function
+
+    ''' <summary>Tips off (valbera_config.statusvcsabia 'I') and no pop-up campaign in force: the main window opens alone.</summary>
+    Public Sub SemDicasNemPopUp()
+        AtualizacaoWS.Command("insert into valbera_config(statusvcsabia) values ('I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
+        AtualizacaoWS.Command("update valbera_marketing set status = 'I' where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
+    End Sub
+
+    Private ReadOnly Relogios As New List(Of Windows.Forms.Timer)
+
+    ''' <summary>
+    ''' Once a visible form of type T is open and pronto holds for it (the modal dialog the program
+    ''' waits on), runs acao on it once from a timer of that dialog's message loop, as the user acting
+    ''' on it. An exception goes to erros and closes that form: under Mono one thrown in a Tick ends
+    ''' the test host. The timers stop at the next NovaPasta.
+    ''' </summary>
+    Public Sub AoAbrir(Of T As Windows.Forms.Form)(ByVal acao As Action(Of T), Optional ByVal pronto As Func(Of T, Boolean) = Nothing, Optional ByVal erros As List(Of String) = Nothing)
+        Dim relogio As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler relogio.Tick, Sub()
+                                     For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
+                                         If TypeOf f Is T AndAlso f.Visible AndAlso (pronto Is Nothing OrElse pronto(DirectCast(f, T))) Then
+                                             relogio.Stop()
+                                             Try
+                                                 acao(DirectCast(f, T))
+                                             Catch ex As Exception
+                                                 If erros IsNot Nothing Then erros.Add(ex.ToString)
+                                                 f.Close()
+                                             End Try
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        Relogios.Add(relogio)
+        relogio.Start()
+    End Sub
 
     ''' <summary>
     ''' Answers the dialog that will be open after the pause, as a user would: keys sent to the

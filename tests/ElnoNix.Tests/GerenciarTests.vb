@@ -5,49 +5,14 @@ Imports System.Windows.Forms
 ' the order screen (frmPedido_Digitar) writes them; then the rules they rest on.
 <Collection("Programa")>
 Public Class GerenciarTests
-    Implements IDisposable
-
-    Private ReadOnly Relogios As New List(Of Timer)
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each relogio As Timer In Relogios
-            relogio.Dispose()
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Once an open, visible form passes pronto (the modal dialog the program waits on), runs acao on
-    ''' it once from a timer of that dialog's message loop, as the user acting on it. An exception is
-    ''' kept in erros: under Mono one thrown in a Tick ends the test host.
-    ''' </summary>
-    Private Sub AoAbrir(ByVal pronto As Func(Of Form, Boolean), ByVal acao As Action(Of Form), Optional ByVal erros As List(Of String) = Nothing)
-        Dim relogio As New Timer With {.Interval = 300}
-        AddHandler relogio.Tick, Sub()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                         If f.Visible AndAlso pronto(f) Then
-                                             relogio.Stop()
-                                             Try
-                                                 acao(f)
-                                             Catch ex As Exception
-                                                 If erros IsNot Nothing Then erros.Add(ex.ToString)
-                                                 f.Close()
-                                             End Try
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        Relogios.Add(relogio)
-        relogio.Start()
-    End Sub
 
     ''' <summary>Answers the next message box with the button of that text; returns the list its caption goes into.</summary>
     Private Function Responde(ByVal botao As String) As List(Of String)
         Dim vistas As New List(Of String)
-        AoAbrir(Function(f) f.GetType.Name = "MessageBoxForm",
-                Sub(f)
-                    vistas.Add(f.Text)
-                    f.Controls.OfType(Of Button).First(Function(b) b.Text = botao).PerformClick()
-                End Sub)
+        AoAbrir(Of Form)(Sub(f)
+                             vistas.Add(f.Text)
+                             f.Controls.OfType(Of Button).First(Function(b) b.Text = botao).PerformClick()
+                         End Sub, Function(f) f.GetType.Name = "MessageBoxForm")
         Return vistas
     End Function
 
@@ -57,12 +22,8 @@ Public Class GerenciarTests
     ''' the program from the stand-in.
     ''' </summary>
     Private Shared Function PastaComPedidos() As String
-        ' Under Mono an Application.Exit with no message loop running (Sub Main without a licence)
-        ' leaves a quit pending that would end the next dialog at once; DoEvents takes it.
-        Application.DoEvents()
         Dim pasta As String = NovaPasta()
-        AtualizacaoWS.Command("insert into valbera_config(statusvcsabia) values ('I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
-        AtualizacaoWS.Command("delete from valbera_marketing where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
+        SemDicasNemPopUp()
         AtualizacaoWS.PegarPedidosAnteriores()
         AtualizacaoWS.PegaRetornoPedidos()
         Return pasta
@@ -216,7 +177,7 @@ Public Class GerenciarTests
         PastaComPedidos()
         Dim vistas As New List(Of String), erros As New List(Of String)
         Dim linhas As Func(Of frmTitulos, String) = Function(t) String.Join(" ", t.dtgvPedidos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(t.titulo.Name).Value & "-" & r.Cells(t.parcela.Name).Value))
-        AoAbrir(Function(f) TypeOf f Is frmTitulos,
+        AoAbrir(Of frmTitulos)(
                 Sub(f)
                     Dim t As frmTitulos = DirectCast(f, frmTitulos)
                     vistas.Add(linhas(t))
@@ -227,7 +188,7 @@ Public Class GerenciarTests
                     Escolhe(t.cboClientes, 1003)
                     vistas.Add(linhas(t))
                     t.btnFechar.PerformClick()
-                End Sub, erros)
+                End Sub, erros:=erros)
 
         Call New frmTitulos().CarregaTitulos()
 
@@ -242,10 +203,10 @@ Public Class GerenciarTests
         PastaComPedidos()
         AtualizacaoWS.Command("delete from valbera_titulo", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
         Dim abriu As Boolean = False
-        AoAbrir(Function(f) TypeOf f Is frmTitulos, Sub(f)
-                                                        abriu = True
-                                                        f.Close()
-                                                    End Sub)
+        AoAbrir(Of frmTitulos)(Sub(f)
+                                   abriu = True
+                                   f.Close()
+                               End Sub)
         Dim mensagens As List(Of String) = Responde("OK")
 
         Call New frmTitulos().CarregaTitulos()
@@ -271,18 +232,18 @@ Public Class GerenciarTests
         Next
         item.ExecuteNonQuery()
         Dim vistas As New List(Of String), erros As New List(Of String)
-        AoAbrir(Function(f) TypeOf f Is frmPedidosDivergencias,
+        AoAbrir(Of frmPedidosDivergencias)(
                 Sub(f)
                     Dim d As frmPedidosDivergencias = DirectCast(f, frmPedidosDivergencias)
                     vistas.Add(d.txtnroPedidope.Text & " " & d.dtgvProdutos.Rows.Count & " " & d.lblVlFaturados.Text)
                     d.Close()
-                End Sub, erros)
-        AoAbrir(Function(f) TypeOf f Is frmPedidoDivOnline,
+                End Sub, erros:=erros)
+        AoAbrir(Of frmPedidoDivOnline)(
                 Sub(f)
                     Dim d As frmPedidoDivOnline = DirectCast(f, frmPedidoDivOnline)
                     vistas.Add(d.txtnroPedidope.Text & " " & d.dtgvProdutos.Rows.Count & " " & d.txtValorCS.Text)
                     d.Button1.PerformClick()
-                End Sub, erros)
+                End Sub, erros:=erros)
         Dim fr As New frmPedidosGerenciar
         fr.Show()
         Try

@@ -34,9 +34,7 @@ Public Class InicioTests
     <Fact>
     Public Sub Com_licença_e_carga_Main_abre_a_janela_principal_e_F12_encerra()
         NovaPasta()
-        ' This test's data: tips off and no pop-up campaign, so the main window is the only window.
-        AtualizacaoWS.Command("insert into valbera_config(statusvcsabia) values ('I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
-        AtualizacaoWS.Command("update valbera_marketing set status = 'I' where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
+        SemDicasNemPopUp()
         principal.ConexãoBD_Cliente.FechaConexao()
         principal.ConexãoBD_Remoto.FechaConexao()
         Dim rodape As String = Nothing

@@ -7,54 +7,14 @@ Imports System.Windows.Forms
 ' that close an order.
 <Collection("Programa")>
 Public Class PedidoTests
-    Implements IDisposable
-
-    Private ReadOnly Relogios As New List(Of System.Windows.Forms.Timer)
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each relogio In Relogios
-            relogio.Dispose()
-        Next
-        For Each janela As Form In Application.OpenForms.Cast(Of Form).ToList
-            janela.Dispose()
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Runs acao once on the first visible open form that passes pronto, from a timer of the modal
-    ''' loop the program waits in, as the user acting on it. An exception goes to erros and closes
-    ''' that form: under Mono one thrown in a Tick ends the test host.
-    ''' </summary>
-    Private Sub AoAbrir(ByVal pronto As Func(Of Form, Boolean), ByVal acao As Action(Of Form), ByVal erros As List(Of String))
-        Dim relogio As New System.Windows.Forms.Timer With {.Interval = 300}
-        AddHandler relogio.Tick, Sub()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                         If f.Visible AndAlso pronto(f) Then
-                                             relogio.Stop()
-                                             Try
-                                                 acao(f)
-                                             Catch ex As Exception
-                                                 erros.Add(ex.ToString)
-                                                 f.Close()
-                                             End Try
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        Relogios.Add(relogio)
-        relogio.Start()
-    End Sub
 
     ''' <summary>
     ''' A folder behind the licence with a carga, the tips off (statusvcsabia 'I') and no pop-up
     ''' campaign.
     ''' </summary>
     Private Shared Sub Pasta()
-        ' A quit left pending by an earlier test would end the next dialog at once; DoEvents takes it.
-        Application.DoEvents()
         NovaPasta()
-        AtualizacaoWS.Command("insert into valbera_config(statusvcsabia) values ('I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
-        AtualizacaoWS.Command("update valbera_marketing set status = 'I' where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
+        SemDicasNemPopUp()
     End Sub
 
     ''' <summary>What frmSelecionaInformações leaves after "Confirmar": table 1 (company 1, no adjustment), boleto, 30 days, retail segment.</summary>
@@ -85,7 +45,7 @@ Public Class PedidoTests
         principal.SplashPrincipal = New frmSplash
         Dim janela As frmprincipal = ElnoNix.My.MyProject.Forms.frmprincipal
         janela.Show()
-        AoAbrir(Function(x) TypeOf x Is frmSelecionaInformações,
+        AoAbrir(Of frmSelecionaInformações)(
                 Sub(x)
                     Dim s As frmSelecionaInformações = CType(x, frmSelecionaInformações)
                     s.cboCliente.SelectedValue = CLng(cliente)
@@ -93,8 +53,8 @@ Public Class PedidoTests
                     s.cboFormadePagamento.SelectedValue = 1L
                     s.cboCondiçãodePagamento.SelectedValue = 2L
                     s.btnconfirmar.PerformClick()
-                End Sub, erros)
-        AoAbrir(Function(x) TypeOf x Is frmPedido_Digitar,
+                End Sub, erros:=erros)
+        AoAbrir(Of frmPedido_Digitar)(
                 Sub(x)
                     Dim f As frmPedido_Digitar = CType(x, frmPedido_Digitar)
                     AddHandler f.FormClosed, Sub() fim = True
@@ -118,7 +78,7 @@ Public Class PedidoTests
                         If fila.Count > 0 Then Responde(fila.Dequeue, dialogos, erros)
                         f.Close()
                     Loop While f.Visible AndAlso fila.Count > 0
-                End Sub, erros)
+                End Sub, erros:=erros)
 
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         janela.DigitarPedidosToolStripMenuItem.PerformClick()
@@ -137,12 +97,12 @@ Public Class PedidoTests
 
     ''' <summary>Clicks the button whose Tag is resposta in the next frmDialogo, noting its message and whether "Finalizar" was on.</summary>
     Private Sub Responde(ByVal resposta As String, ByVal dialogos As List(Of String), ByVal erros As List(Of String))
-        AoAbrir(Function(x) TypeOf x Is frmDialogo,
+        AoAbrir(Of frmDialogo)(
                 Sub(x)
                     Dim d As frmDialogo = CType(x, frmDialogo)
                     dialogos.Add(d.lblMenssagem.Text & If(d.btnFinalizar.Enabled, " [Finalizar]", ""))
                     d.Controls.OfType(Of Button).First(Function(b) CStr(b.Tag) = resposta).PerformClick()
-                End Sub, erros)
+                End Sub, erros:=erros)
     End Sub
 
     Private Shared Function Itens(ByVal codigo As Integer) As String()
@@ -177,11 +137,11 @@ Public Class PedidoTests
         Pasta()
         Dim erros As New List(Of String)
         Dim tamanho As Drawing.Size
-        AoAbrir(Function(x) TypeOf x Is frmPedFotoProduto,
+        AoAbrir(Of frmPedFotoProduto)(
                 Sub(x)
                     tamanho = CType(x, frmPedFotoProduto).pbImagemProduto.Image.Size
                     x.Close()
-                End Sub, erros)
+                End Sub, erros:=erros)
 
         Dim imagens As String = New frmPedFotoProduto().AbrirImagem("2005")
 
@@ -197,11 +157,10 @@ Public Class PedidoTests
         Pasta()
         Dim erros As New List(Of String)
         Dim avisos As New List(Of String)
-        AoAbrir(Function(x) x.GetType.Name = "MessageBoxForm",
-                Sub(x)
-                    avisos.Add(x.Controls.OfType(Of Label).Select(Function(l) l.Text).FirstOrDefault & x.Text)
-                    x.Controls.OfType(Of Button).First.PerformClick()
-                End Sub, erros)
+        AoAbrir(Of Form)(Sub(x)
+                             avisos.Add(x.Controls.OfType(Of Label).Select(Function(l) l.Text).FirstOrDefault & x.Text)
+                             x.Controls.OfType(Of Button).First.PerformClick()
+                         End Sub, Function(x) x.GetType.Name = "MessageBoxForm", erros)
 
         Call New frmPedFotoProduto().AbrirImagem("9999")
 

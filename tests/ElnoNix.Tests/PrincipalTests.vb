@@ -5,9 +5,6 @@ Imports System.Windows.Forms
 ' notes, 19 logs, 18 carta náutica; then the rules they rest on.
 <Collection("Programa")>
 Public Class PrincipalTests
-    Implements IDisposable
-
-    Private ReadOnly Relogios As New List(Of Timer)
     Private ReadOnly Suporte As String = Path.Combine(Raiz, "stubs", "Servidor", "bin", "Debug", "net48", "dados", "ftp", "suporte")
 
     ''' <summary>The main window as the program reaches it: its default instance.</summary>
@@ -16,30 +13,6 @@ Public Class PrincipalTests
             Return Global.ElnoNix.My.MyProject.Forms.frmprincipal
         End Get
     End Property
-
-    ''' <summary>
-    ''' Once a visible form of type T is open and pronto holds for it (the modal dialog the program
-    ''' waits on), runs acao on it once from a timer of that dialog's message loop, as the user acting
-    ''' on it. acao must not throw: under Mono an exception in a Tick ends the test host.
-    ''' </summary>
-    Private Sub AoAbrir(Of T As Form)(ByVal acao As Action(Of T), Optional ByVal pronto As Func(Of T, Boolean) = Nothing)
-        Dim relogio As New Timer With {.Interval = 300}
-        AddHandler relogio.Tick, Sub()
-                                     Dim abertos As New List(Of Form)
-                                     For Each f As Form In Application.OpenForms
-                                         abertos.Add(f)
-                                     Next
-                                     For Each f As Form In abertos
-                                         If TypeOf f Is T AndAlso f.Visible AndAlso (pronto Is Nothing OrElse pronto(DirectCast(f, T))) Then
-                                             relogio.Stop()
-                                             acao(DirectCast(f, T))
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        Relogios.Add(relogio)
-        relogio.Start()
-    End Sub
 
     ''' <summary>Answers the MessageBox of that caption with OK; returns the list its captions go into.</summary>
     Private Function Mensagens(ByVal titulo As String) As List(Of String)
@@ -50,12 +23,6 @@ Public Class PrincipalTests
                          End Sub, Function(f) f.Text = titulo)
         Return vistas
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each relogio As Timer In Relogios
-            relogio.Dispose()
-        Next
-    End Sub
 
     ''' <summary>An image file the sync would have downloaded (imagens\pu, imagens\fu).</summary>
     Private Shared Sub Imagem(ByVal arquivo As String, ByVal largura As Integer, ByVal altura As Integer)

@@ -6,7 +6,6 @@ Imports System.Reflection
 ' sync's private steps through reflection, as nothing else exposes them.
 <Collection("Programa")>
 Public Class SincronizacaoTests
-    Implements IDisposable
 
     Private Shared Function Passo(ByVal sinc As Sincronizacao, ByVal nome As String, ParamArray argumentos() As Object) As Object
         Return GetType(Sincronizacao).GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sinc, argumentos)
@@ -45,21 +44,9 @@ Public Class SincronizacaoTests
         Return Valor("select " & coluna & " from valbera_pedcab where cod_pedidope = " & cod_pedidope)
     End Function
 
-    ' The fixture's carga download leaves its splash open; Main's test counts the open forms.
-    Private Shared Sub FechaJanelas()
-        For Each janela As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
-            janela.Dispose()
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        FechaJanelas()
-    End Sub
-
     <Fact>
     Public Sub F4_com_a_licença_recusada_mostra_a_recusa_e_devolve_a_janela_principal_que_acompanha_os_retornos()
         NovaPasta()
-        FechaJanelas()
         ' No pop-up campaign and no tips, so the only dialog is the refusal.
         AtualizacaoWS.Command("update valbera_marketing set status = 'I' where tipo = 'PU'", principal.ConexãoBD_Remoto.RetConexão).ExecuteNonQuery()
         AtualizacaoWS.Command("insert into valbera_config(webservice, ped_tempdisp, statusvcsabia) values ('" & principal.WS.Url & "', 30, 'I')", principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
