@@ -98,7 +98,9 @@ Public Class Versao
                     End If
 
                     exe = CaminhoTemp(dados.Tables(0).Rows(0)("executar").ToString)
-                    Process.Start(exe, " /passive /promptrestart")
+                    ' Mono 6.8's Process.Start(file) fails with "Access denied", so the installer is handed to
+                    ' xdg-open by its full path; xdg-open takes no installer switches (" /passive /promptrestart").
+                    Process.Start("xdg-open", """" & exe & """")
                     End
                     retorno = True ' retorna true para indicar que ha uma nova versao
                 End If
