@@ -1,4 +1,5 @@
 Imports System.Diagnostics
+Imports System.Reflection
 
 ' What a test needs before it reaches a job: the program's folder with its own data, opened the way
 ' Sub Main opens it. test.sh starts the stand-in server and FTP and puts 7z.exe on PATH.
@@ -8,6 +9,36 @@ Friend Module Ambiente
     Public Const LicencaTeste As String = "LIC-TESTE-01"
 
     Public ReadOnly Raiz As String = AchaRaiz()
+
+    ''' <summary>
+    ''' The data folder of the stand-in server that answers on 8002 and the folder the support FTP
+    ''' serves, read from their command lines: they may be another clone's (ambiente.sh then starts none).
+    ''' </summary>
+    Public ReadOnly DadosServidor As String = Argumento("Servidor.exe", Nothing)
+    Public ReadOnly PastaFtp As String = Argumento("pyftpdlib", "-d")
+
+    ''' <summary>Seconds a test may leave a window open before the guard (Vigia) ends it and fails the test.</summary>
+    Public Const Limite As Integer = 60
+    ''' <summary>The windows the guard ended in this test.</summary>
+    Public ReadOnly SemResposta As New List(Of String)
+
+    ''' <summary>The argument after opcao (Nothing: after the program) of the running process of that program.</summary>
+    Private Function Argumento(ByVal programa As String, ByVal opcao As String) As String
+        For Each processo As String In Directory.GetDirectories("/proc")
+            Dim args As String() = {}
+            Try
+                args = File.ReadAllText(Path.Combine(processo, "cmdline")).Split(ChrW(0))
+            Catch ex As Exception
+            End Try
+            Dim i As Integer = Array.FindIndex(args, Function(a) a.EndsWith(programa))
+            If i >= 0 AndAlso opcao IsNot Nothing Then i = Array.IndexOf(args, opcao, i)
+            If i >= 0 AndAlso i + 1 < args.Length Then
+                ' The server without an argument keeps its data in "dados" beside it.
+                Return If(args(i + 1) = "", Path.Combine(Path.GetDirectoryName(args(i)), "dados"), args(i + 1))
+            End If
+        Next
+        Return Nothing
+    End Function
 
     Private Function AchaRaiz() As String
         Dim pasta As String = AppDomain.CurrentDomain.BaseDirectory
@@ -34,6 +65,17 @@ Friend Module Ambiente
         ' Handles what an earlier test left queued, e.g. the quit of an Application.Exit with no loop
         ' running, which would otherwise close this test's first dialog at once.
         Windows.Forms.Application.DoEvents()
+        ' A new start's state: no program settings in Mono's per-user registry (a fresh machine), and
+        ' what Main and the jobs set in this process back to its first value.
+        Try
+            Interaction.DeleteSetting("VALBERA", principal.NomedoPrograma)
+        Catch ex As ArgumentException
+        End Try
+        GetType(principal).GetField("PrimeiraExecução", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, False)
+        parametros.selecionado = New inf_dm_pedido
+        funcoes.pedidotransmitir = False
+        principal.ExistemPedidosParaAnalise = False
+        Vigia(Limite)
         principal.ConexãoBD_Cliente.FechaConexao()
         principal.ConexãoBD_Remoto.FechaConexao()
         Dim pasta As String = Path.Combine(Path.GetTempPath(), "elnonix-testes", Guid.NewGuid.ToString("N"))
@@ -96,13 +138,39 @@ Friend Module Ambiente
         relogio.Start()
     End Sub
 
+    ''' <summary>Answers the next message box with the button of that text; returns the list its caption goes into.</summary>
+    Public Function Responde(ByVal botao As String) As List(Of String)
+        Dim vistas As New List(Of String)
+        AoAbrir(Of Windows.Forms.Form)(Sub(f)
+                                           vistas.Add(f.Text)
+                                           f.Controls.OfType(Of Windows.Forms.Button).First(Function(b) b.Text = botao).PerformClick()
+                                       End Sub, Function(f) f.GetType.Name = "MessageBoxForm")
+        Return vistas
+    End Function
+
     ''' <summary>
-    ''' Answers the dialog that will be open after the pause, as a user would: keys sent to the
-    ''' display; with janela, once a window of that title is shown (the pause then counts from it).
+    ''' Once the test has run for segundos, disposes every window still open and notes it in SemResposta,
+    ''' so an unanswered dialog ends its test (failed by Vigiado) instead of hanging the run. From then
+    ''' on a new guard does so every second: this one stays busy while a window it ends opens another.
     ''' </summary>
-    Public Sub Tecla(ByVal teclas As String, Optional ByVal segundos As Double = 3, Optional ByVal janela As String = Nothing)
-        Dim espera As String = If(janela Is Nothing, "", "xdotool search --sync --onlyvisible --name '^" & janela & "$' >/dev/null; ")
-        Process.Start("bash", "-c """ & espera & "sleep " & segundos.ToString(Globalization.CultureInfo.InvariantCulture) & "; xdotool key " & teclas & """")
+    Private Sub Vigia(ByVal segundos As Integer)
+        Dim fim As Date = Date.Now.AddSeconds(segundos)
+        Dim relogio As New Windows.Forms.Timer With {.Interval = 500}
+        AddHandler relogio.Tick, Sub()
+                                     If Date.Now < fim Then Return
+                                     relogio.Stop()
+                                     Vigia(1)
+                                     For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Visible).ToList
+                                         SemResposta.Add(f.GetType.Name & " """ & f.Text & """")
+                                         Try
+                                             f.Dispose()
+                                         Catch ex As Exception
+                                             SemResposta.Add(ex.Message)
+                                         End Try
+                                     Next
+                                 End Sub
+        Relogios.Add(relogio)
+        relogio.Start()
     End Sub
 
     Public Sub Executa(ByVal comando As String)
@@ -118,3 +186,15 @@ Friend Module Ambiente
     End Function
 
 End Module
+
+''' <summary>Fails a test whose windows the guard (Ambiente.Vigia) had to end.</summary>
+Public Class Vigiado
+    Inherits Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub After(ByVal metodo As MethodInfo)
+        Dim fechadas As String = String.Join(", ", SemResposta)
+        SemResposta.Clear()
+        Assert.True(fechadas = "", "Sem resposta em " & Limite & " s, fechadas pela guarda: " & fechadas)
+    End Sub
+
+End Class

@@ -1,5 +1,5 @@
 ' Job 3: the web-service address saved by the settings dialog is the one the start then uses.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class ConfiguracaoTests
 
     <Fact>

@@ -1,5 +1,5 @@
 ' Job 21: the typed DataSet builds, and a table of it fills through the program's OleDb path.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class DataSetTests
 
     <Fact>

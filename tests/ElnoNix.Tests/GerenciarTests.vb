@@ -3,18 +3,8 @@ Imports System.Windows.Forms
 ' Jobs 10 (manage orders), 11 (order PDF) and 12 (open titles) behind the licence, on the licence's
 ' previous orders and returns brought from the stand-in by the program, and on orders written as
 ' the order screen (frmPedido_Digitar) writes them; then the rules they rest on.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class GerenciarTests
-
-    ''' <summary>Answers the next message box with the button of that text; returns the list its caption goes into.</summary>
-    Private Function Responde(ByVal botao As String) As List(Of String)
-        Dim vistas As New List(Of String)
-        AoAbrir(Of Form)(Sub(f)
-                             vistas.Add(f.Text)
-                             f.Controls.OfType(Of Button).First(Function(b) b.Text = botao).PerformClick()
-                         End Sub, Function(f) f.GetType.Name = "MessageBoxForm")
-        Return vistas
-    End Function
 
     ''' <summary>
     ''' A folder behind the licence with a carga, the tips turned off (valbera_config.statusvcsabia

@@ -1,8 +1,9 @@
 Imports System.Globalization
+Imports System.Reflection
 Imports System.Threading
 
 ' Job 1 (start) and the rules it rests on.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class InicioTests
 
     <Fact>
@@ -23,9 +24,14 @@ Public Class InicioTests
     Public Sub Sem_licença_Main_mostra_a_recusa_e_termina_sem_gravar_licença()
         NovaPasta(licenca:=False, carga:=False)
         principal.ConexãoBD_Cliente.FechaConexao()
-        Tecla("Return", 1, "BrivoMex Client")
-        Tecla("Return Tab Return", 4, "BrivoMex Client")
+        ' An empty key is refused; then "Cancelar".
+        Dim recusa As List(Of String) = Responde("OK")
+        AoAbrir(Of frmMinhaLicença)(Sub(f)
+                                       f.btnOk.PerformClick()
+                                       f.btnCancel.PerformClick()
+                                   End Sub)
         principal.Main()
+        Assert.Equal({principal.NomedoPrograma}, recusa)
         Assert.True(principal.ConexãoBD_Cliente.Conecta(utlconexaoOle.Banco_Conectar.DB_Cliente))
         Assert.Equal(0L, Valor("select count(*) from valbera_licenca"))
         Assert.Equal(0, Windows.Forms.Application.OpenForms.Count)
@@ -38,21 +44,12 @@ Public Class InicioTests
         principal.ConexãoBD_Cliente.FechaConexao()
         principal.ConexãoBD_Remoto.FechaConexao()
         Dim rodape As String = Nothing
-        Dim relogio As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler relogio.Tick, Sub()
-                                     For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
-                                         If TypeOf f Is frmprincipal AndAlso f.Visible Then
-                                             Dim janela As frmprincipal = f
-                                             rodape = janela.lblIDmaquina.Text & "|" & janela.LblLicença.Text & "|" & janela.lblVersão.Text
-                                             relogio.Stop()
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        relogio.Start()
-        Tecla("F12", 2, "BrivoMex Client")
+        AoAbrir(Of frmprincipal)(Sub(janela)
+                                     rodape = janela.lblIDmaquina.Text & "|" & janela.LblLicença.Text & "|" & janela.lblVersão.Text
+                                     ' F12 as the window gets it (KeyPreview): its KeyDown.
+                                     GetType(Windows.Forms.Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(janela, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.F12)})
+                                 End Sub)
         principal.Main()
-        relogio.Dispose()
         Assert.Equal("Id da Maquina: " & principal.Info.idmaquina & "| Licença Ativa: " & LicencaTeste & "|Versão: " & GetType(principal).Assembly.GetName().Version.ToString, rodape)
         Assert.Equal(0, Windows.Forms.Application.OpenForms.Count)
     End Sub

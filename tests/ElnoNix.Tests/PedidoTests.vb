@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 ' Jobs 8 (new order) and 9 (product photo) behind the licence, on a carga the program brought from
 ' the stand-in; then the rules they rest on: progressive discount tiers, ST, combos and the answers
 ' that close an order.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class PedidoTests
 
     ''' <summary>

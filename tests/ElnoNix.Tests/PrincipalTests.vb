@@ -3,9 +3,9 @@ Imports System.Windows.Forms
 
 ' Jobs of the main window behind the licence: 16 marketing, 17 "Você sabia", 13 support, 15 release
 ' notes, 19 logs, 18 carta náutica; then the rules they rest on.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class PrincipalTests
-    Private ReadOnly Suporte As String = Path.Combine(Raiz, "stubs", "Servidor", "bin", "Debug", "net48", "dados", "ftp", "suporte")
+    Private ReadOnly Suporte As String = Path.Combine(PastaFtp, "suporte")
 
     ''' <summary>The main window as the program reaches it: its default instance.</summary>
     Private Shared ReadOnly Property Janela As frmprincipal
@@ -13,16 +13,6 @@ Public Class PrincipalTests
             Return Global.ElnoNix.My.MyProject.Forms.frmprincipal
         End Get
     End Property
-
-    ''' <summary>Answers the MessageBox of that caption with OK; returns the list its captions go into.</summary>
-    Private Function Mensagens(ByVal titulo As String) As List(Of String)
-        Dim vistas As New List(Of String)
-        AoAbrir(Of Form)(Sub(f)
-                             vistas.Add(f.Text)
-                             f.Close()
-                         End Sub, Function(f) f.Text = titulo)
-        Return vistas
-    End Function
 
     ''' <summary>An image file the sync would have downloaded (imagens\pu, imagens\fu).</summary>
     Private Shared Sub Imagem(ByVal arquivo As String, ByVal largura As Integer, ByVal altura As Integer)
@@ -138,7 +128,7 @@ Public Class PrincipalTests
     <Fact>
     Public Sub F11_sem_as_notas_de_versão_mostra_a_mensagem_do_programa()
         NovaPasta(licenca:=True, carga:=False)
-        Dim vistas As List(Of String) = Mensagens(principal.NomedoPrograma)
+        Dim vistas As List(Of String) = Responde("OK")
         Janela.NotasDeVersãoToolStripMenuItem.PerformClick()
         Assert.Equal({principal.NomedoPrograma}, vistas)
     End Sub
@@ -175,7 +165,7 @@ Public Class PrincipalTests
 
         Assert.Equal(0L, Valor("select count(*) from valbera_cartanautica"))
         Assert.Equal(LicencaTeste & "|CL|PU|" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00|" & LicencaTeste,
-                     Sqlite(Path.Combine(Raiz, "stubs", "Servidor", "bin", "Debug", "net48", "dados", "servidor.db"),
+                     Sqlite(Path.Combine(DadosServidor, "servidor.db"),
                             "select licenca, evento, onde, quando, quem from srv_eventos where qual = '" & qual & "'"))
     End Sub
 
@@ -214,7 +204,7 @@ Public Class PrincipalTests
     Public Sub Sem_campanha_PU_em_vigor_o_PopUp_mostra_o_texto_PU()
         NovaPasta()
         Remoto("update valbera_marketing set inicio = '2099-01-01' where tipo = 'PU'")
-        Dim vistas As List(Of String) = Mensagens("Pop Up")
+        Dim vistas As List(Of String) = Responde("OK")
         funcoes.Marketing_Lateral_Fundo(True)
         Assert.Equal({"Pop Up"}, vistas)
     End Sub
@@ -225,10 +215,10 @@ Public Class PrincipalTests
         Imagem(Path.Combine(pasta, "imagens", "pu", "lancamento_cafe.png"), 48, 32)
         Remoto("update valbera_marketingsppu set http_link1 = 'tabela_precos.pdf' where cod_marketing = 3")
         AoAbrir(Of PopUp)(Sub(f)
-                              Dim ponto As Point = f.LinkLabel1.PointToScreen(New Point(5, 5))
-                              Process.Start(New ProcessStartInfo("xdotool", "mousemove " & ponto.X & " " & ponto.Y & " click 1") With {.UseShellExecute = False})
+                              ' The click as the label raises it for its link.
+                              GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
+                              f.Close()
                           End Sub, Function(f) f.LinkLabel1.Text <> "LinkLabel1")
-        AoAbrir(Of PopUp)(Sub(f) f.Close(), Function(f) CLng(Valor("select count(*) from valbera_cartanautica where evento = 'CL'")) > 0)
         funcoes.Marketing_Lateral_Fundo(True)
         Assert.Equal("CL|PU|tabela_precos.pdf", Sqlite(Path.Combine(pasta, "DB_Cliente.mdb"), "select evento, onde, qual from valbera_cartanautica where onde = 'PU'"))
     End Sub

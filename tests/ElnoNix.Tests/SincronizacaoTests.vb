@@ -4,20 +4,12 @@ Imports System.Reflection
 ' (version check). The licence server refuses every licence, so past the LicencaOK check the tests
 ' call what IniciaSincronizacao runs there, on a folder holding a licence row and a carga; the
 ' sync's private steps through reflection, as nothing else exposes them.
-<Collection("Programa")>
+<Collection("Programa"), Vigiado>
 Public Class SincronizacaoTests
 
     Private Shared Function Passo(ByVal sinc As Sincronizacao, ByVal nome As String, ParamArray argumentos() As Object) As Object
         Return GetType(Sincronizacao).GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sinc, argumentos)
     End Function
-
-    ''' <summary>
-    ''' Clicks the button whose label starts with inicio once it shows, as a user would (ASCII only:
-    ''' xdotool matches the bytes of the X window name).
-    ''' </summary>
-    Private Shared Sub Clica(ByVal inicio As String)
-        Process.Start("bash", "-c ""w=$(xdotool search --sync --onlyvisible --name '^" & inicio & "' | head -1); sleep 1; eval $(xdotool getmouselocation --shell); xdotool mousemove --window $w 5 5 click 1 mousemove $X $Y""")
-    End Sub
 
     ''' <summary>
     ''' An order of client 1001 (table 1, company 1, 30 days), written by plain parameterised inserts in
@@ -56,8 +48,9 @@ Public Class SincronizacaoTests
         funcoes.pedidotransmitir = True
         Dim janela As frmprincipal = ElnoNix.My.MyProject.Forms.frmprincipal
         janela.Show()
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Dim recusa As List(Of String) = Responde("OK")
         janela.btnSincronizar.PerformClick()
+        Assert.Equal({principal.NomedoPrograma}, recusa)
         Assert.True(janela.Visible)
         Assert.True(janela.tmRetorno.Enabled)
         Assert.Equal(New Date(2024, 1, 2, 3, 4, 5), CDate(Valor("select tempodamaquina from valbera_licenca")))
@@ -82,8 +75,9 @@ Public Class SincronizacaoTests
         Dim sinc As New Sincronizacao
         GetType(Sincronizacao).GetField("Cargas", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(sinc, {"http://127.0.0.1:8002/arquivos/cargas/inexistente.7z"})
         principal.ConexãoBD_Remoto.FechaConexao()
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Dim aviso As List(Of String) = Responde("OK")
         Assert.False(Passo(sinc, "BaixaCargas"))
+        Assert.Equal({principal.NomedoPrograma}, aviso)
         Assert.Equal(Date.Today.AddDays(-1), CDate(Valor("select tempodamaquina from valbera_licenca")).Date)
         Assert.True(principal.ConexãoBD_Remoto.Conecta(utlconexaoOle.Banco_Conectar.DB_Remoto))
         Assert.Equal(8L, Valor("select count(*) from valbera_produtos", True))
@@ -132,7 +126,7 @@ Public Class SincronizacaoTests
     Public Sub Transmissão_sem_divergência_fecha_o_pedido_e_grava_cod_pedido_situação_e_data()
         NovaPasta()
         Pedido(1, "F", Nothing, {2002, "UN", 1, 2, 8.5})
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Responde("Yes")
         AtualizacaoWS.TransmitePedido()
         Assert.True(CLng(Cabeçalho(1, "cod_pedido")) > 0)
         Assert.Equal("1", Cabeçalho(1, "situacaope"))
@@ -145,8 +139,8 @@ Public Class SincronizacaoTests
     Public Sub Transmissão_com_divergência_aceita_T_fecha_com_preço_corrigido_e_grava_o_log()
         NovaPasta()
         Pedido(1, "F", Nothing, {2002, "UN", 1, 2, 8.0})
-        Tecla("Return", 1, principal.NomedoPrograma)
-        Clica("Transmitir com corre")
+        Responde("Yes")
+        AoAbrir(Of frmPedidoDivOnline)(Sub(f) f.Button2.PerformClick())
         AtualizacaoWS.TransmitePedido()
         Dim cod_pedido As Long = CLng(Cabeçalho(1, "cod_pedido"))
         Assert.Equal("1", Cabeçalho(1, "situacaope"))
@@ -160,8 +154,8 @@ Public Class SincronizacaoTests
     Public Sub Transmissão_com_divergência_recusada_C_cancela_no_servidor_e_volta_o_pedido_a_3()
         NovaPasta()
         Pedido(1, "F", Nothing, {2002, "UN", 1, 2, 8.0})
-        Tecla("Return", 1, principal.NomedoPrograma)
-        Clica("Cancelar transmiss")
+        Responde("Yes")
+        AoAbrir(Of frmPedidoDivOnline)(Sub(f) f.Button1.PerformClick())
         AtualizacaoWS.TransmitePedido()
         Assert.Equal("3", Cabeçalho(1, "situacaope"))
         Assert.IsType(Of DBNull)(Cabeçalho(1, "cod_pedido"))
@@ -172,7 +166,7 @@ Public Class SincronizacaoTests
     Public Sub Itens_recusados_pelo_servidor_deixam_o_pedido_pendente_para_a_próxima_sincronização()
         NovaPasta()
         Pedido(1, "F", Nothing, {9999, "UN", 1, 2, 8.5})
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Responde("Yes")
         AtualizacaoWS.TransmitePedido()
         Assert.Equal("F", Cabeçalho(1, "situacaope"))
         Assert.IsType(Of DBNull)(Cabeçalho(1, "cod_pedido"))
@@ -199,7 +193,7 @@ Public Class SincronizacaoTests
         NovaPasta(carga:=False)
         ' Product 2007 has no stock on the stand-in: the order closes unserved.
         Pedido(1, "F", Nothing, {2007, "CX", 12, 1, 36.0})
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Responde("Yes")
         AtualizacaoWS.TransmitePedido()
         AtualizacaoWS.PegaRetornoPedidos()
         Assert.Equal("2", Cabeçalho(1, "situacaope"))
@@ -228,7 +222,7 @@ Public Class SincronizacaoTests
         Dim sinc As New Sincronizacao
         AtualizacaoWS.Busca_HTTP_FTP()
         Passo(sinc, "RotinaPosSincronizacao", True)
-        Tecla("Return", 1, principal.NomedoPrograma)
+        Responde("OK")
         Passo(sinc, "FinalizaSincronizacao")
         Assert.Equal(0L, Valor("select count(*) from valbera_cartanautica"))
         Assert.Equal(1L, Valor("select count(*) from valbera_pedcab where cod_pedido = 5001"))
