@@ -64,7 +64,8 @@ Partial Module AtualizacaoWS
 
 
         Catch ex As Exception
-            LogErro("Falha ao executar: Atualização.AtualizaMarketingPUImagem")
+            DefiniIdiomaDoAPP2()
+            LogErro("Falha ao executar: Atualização.AtualizaMarketingPUImagem - " & ex.ToString())
         End Try
 
     End Sub
@@ -114,7 +115,8 @@ Partial Module AtualizacaoWS
 
             Next
         Catch ex As Exception
-            LogErro("Falha ao executar: Atualização.AtualizaMarketingPUTexto")
+            DefiniIdiomaDoAPP2()
+            LogErro("Falha ao executar: Atualização.AtualizaMarketingPUTexto - " & ex.ToString())
         End Try
 
 
