@@ -79,7 +79,7 @@ Module principal
                 If LicençaExiste(PrimeiraExecução) Then
 
                     ' The first sync runs only when the remote connection fails; its errors are
-                    ' swallowed, and the second Conecta call below decides whether the app opens.
+                    ' logged, and the second Conecta call below decides whether the app opens.
                     If ConexãoBD_Remoto.Conecta(utlconexaoOle.Banco_Conectar.DB_Remoto) = False Then
 
                         If PrimeiraExecução = True Then
@@ -91,6 +91,7 @@ Module principal
                             Sinc.PrimeiraSincronizacao = True
                             Sinc.IniciaSincronizacao()
                         Catch ex As Exception
+                            LogErro("Erro na primeira sincronização. Erro: " & ex.Message)
                         End Try
                     End If
 
@@ -181,7 +182,7 @@ Module principal
         dtFormat = culturaBrasileira.DateTimeFormat
         dtFormat.DateSeparator = "/"
         dtFormat.ShortDatePattern = "dd/MM/yyyy"
-        dtFormat.ShortTimePattern = "hh:mm:ss tt"
+        dtFormat.ShortTimePattern = "HH:mm:ss"
 
         nFormat = culturaBrasileira.NumberFormat
         nFormat.NumberDecimalSeparator = ","
