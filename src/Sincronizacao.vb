@@ -88,20 +88,27 @@ Public Class Sincronizacao
         Carga += "?time=" & DateTime.Now.ToBinary 'Carga ?time=-8586254052848011419 - Evita cache de cargas anteriores de uma mesma licença
         Dim Arquivo As System.IO.FileStream = Nothing
         Dim FlagsDeErro As Boolean = False
+        Dim Resp As System.Net.WebResponse = Nothing
+        Dim s As System.IO.Stream = Nothing
         Try
             Arquivo = New System.IO.FileStream(ArquivoHD, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             Dim pedido As System.Net.WebRequest = System.Net.WebRequest.Create(Carga)
             Dim Buffer(40960) As [Byte]
             Dim BufferBytesRead As Integer = 0
-            Dim Resp As System.Net.WebResponse = pedido.GetResponse
+            Resp = pedido.GetResponse
             Dim ArquivoTamanho As Long = Resp.ContentLength
-            Dim s As System.IO.Stream = Resp.GetResponseStream
+            s = Resp.GetResponseStream
             'entra no loop e fica gravando até que acabe todo o arquivo
             Do
                 BufferBytesRead = s.Read(Buffer, 0, (40960))
                 Arquivo.Write(Buffer, 0, BufferBytesRead)
                 CargaTamanho += BufferBytesRead
-                Dim mensagem As String = String.Format("Baixado {0}KB / {1}KB ({2}%)", CInt(CargaTamanho / 1024), CInt(ArquivoTamanho / 1024), CInt(100 * CargaTamanho / ArquivoTamanho))
+                Dim mensagem As String
+                If ArquivoTamanho > 0 Then
+                    mensagem = String.Format("Baixado {0}KB / {1}KB ({2}%)", CInt(CargaTamanho / 1024), CInt(ArquivoTamanho / 1024), CInt(100 * CargaTamanho / ArquivoTamanho))
+                Else
+                    mensagem = String.Format("Baixado {0}KB", CInt(CargaTamanho / 1024))
+                End If
                 SplashSincronizacao.AlteraSplashMensagem(2, mensagem, 0)
             Loop Until BufferBytesRead = 0
             s.Close()
@@ -110,6 +117,8 @@ Public Class Sincronizacao
             FlagsDeErro = True
         Finally
             If Arquivo IsNot Nothing Then Arquivo.Close()
+            If s IsNot Nothing Then s.Close()
+            If Resp IsNot Nothing Then Resp.Close()
         End Try
         'gambiarra para previnir que termine o programa sem apagar os arquivos que vieram com erro e fique faltando campos nos sqlites
         'como estabelecer conexão ao sincronizar uma carga que não existe mais para a licença, ele vai descompactar o arquivo pequeno e ir apagando
@@ -121,9 +130,9 @@ Public Class Sincronizacao
         Dim i As Integer = 1
         Dim FlagsDeErro As Boolean = False : principal.DefiniIdiomaDoAPP2()
 
-        SplashSincronizacao.AlteraSplashMensagem(1, "Efetuando download de carga " & i & "/" & Cargas.Length & ":", 0)
         SplashSincronizacao.PBMax += Cargas.Length
         For Each Carga As String In Cargas
+            SplashSincronizacao.AlteraSplashMensagem(1, "Efetuando download de carga " & i & "/" & Cargas.Length & ":", 0)
             Try
                 If DownloadCarga(Carga) = False Then FlagsDeErro = True
             Catch ex As Exception
@@ -273,13 +282,14 @@ Public Class Sincronizacao
                     partes = ins(i).Split("|"c)
                     IdInstrucao = partes(0)
                     Instrucao = partes(1)
+                    cmm = AtualizacaoWS.Command(Instrucao, ConexãoBD_Cliente.RetConexão)
+                    cmm.ExecuteNonQuery()
                     If Not IdsExecutados.Contains(IdInstrucao) Then
                         IdsExecutados.Add(IdInstrucao)
                         StrExecutada &= IdInstrucao & ";"
                     End If
-                    cmm = AtualizacaoWS.Command(Instrucao, ConexãoBD_Cliente.RetConexão)
-                    cmm.ExecuteNonQuery()
                 Catch ex As Exception
+                    LogErro("ExecutaInstrucoesSql: " & ex.Message)
                 End Try
             Next
             If Not StrExecutada.Equals(String.Empty) Then
