@@ -21,6 +21,7 @@ Public Class Versao
             End If
         Catch ex As Exception
             funcoes.LogErro("Não foi possivel conectar ao banco de dados do cliente para saber se o mesmo possuia pedidos para evitar a atualização. Erro: " + ex.Message)
+            habilitado = True
         End Try
 
 
