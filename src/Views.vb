@@ -31,7 +31,7 @@ Public Class views
                                                   "(p.icmsst * p.qtd_solicitada) AS totalst,       " & _
                                                   "(p.icmsst * p.qtd_atendida) AS totalstret,       " & _
                                                   "Sum(p.qtd_solicitada) AS qtditens,       " & _
-                                                  "Sum(p.qtd_solicitada) AS qtditensret,       " & _
+                                                  "Sum(p.qtd_atendida) AS qtditensret,       " & _
                                                   "(p.valor + p.icmsst - p.desconto) * p.qtd_solicitada AS totalliquido,       " & _
                                                   "(p.valor + p.icmsst - p.desconto) * p.qtd_atendida AS totalliquidoret  " & _
                                              "FROM valbera_peditem AS p " & _
@@ -145,7 +145,6 @@ Public Class views
                                                    "FROM valbera_pedcab  " & _
                                                    "LEFT JOIN (" & dpcv_peditens & ") dpcv_peditens    " & _
                                                      "ON (valbera_pedcab.cod_cliente = dpcv_peditens.cod_cliente)   " & _
-                                                    "AND (valbera_pedcab.cod_maquina = dpcv_peditens.cod_maquina)   " & _
                                                     "AND (valbera_pedcab.cod_pedidope = dpcv_peditens.cod_pedidope) " & _
                                                   "GROUP BY valbera_pedcab.licenca,          " & _
                                                            "valbera_pedcab.cod_pedido,          " & _
