@@ -17,7 +17,7 @@ Public Class frmDescProgress
         Try
             v_Dsa.Fill(v_Dsd)
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
         If v_Dsd.Tables(0).Rows.Count > 0 Then
@@ -25,8 +25,8 @@ Public Class frmDescProgress
             Dim Stxt As String = String.Empty
             Dim SrowAnt, SrowAtu As DataRow
 
-            ' Each step compares a tier with the one before it, so a single row produces no text
-            ' and the dialog opens empty.
+            ' Each step compares a tier with the one before it, so a single row is described
+            ' after the loop.
             For i As Integer = 1 To v_Dsd.Tables(0).Rows.Count - 1
 
                 SrowAnt = v_Dsd.Tables(0).Rows(i - 1)
@@ -66,6 +66,11 @@ Public Class frmDescProgress
 
             Next
 
+            If v_Dsd.Tables(0).Rows.Count = 1 Then
+                SrowAtu = v_Dsd.Tables(0).Rows(0)
+                Stxt = "Comprando acima de " & SrowAtu("quantidade").ToString & " itens vc terá " & SrowAtu("desconto") & "% (R$ " & FormatNumber(SrowAtu("descontor"), 2).ToString & ") de desconto por item."
+            End If
+
             txtDescrição.Text = Stxt
 
             ' Reached only when tiers exist, and blocks until closed. KeyPreview lets Esc close it
@@ -90,7 +95,7 @@ Public Class frmDescProgress
         Try
             v_Dsa.Fill(v_Dsd)
         Catch ex As Exception
-
+            Return desc
         End Try
 
         If v_Dsd.Tables(0).Rows.Count > 0 Then
@@ -121,7 +126,7 @@ Public Class frmDescProgress
         Try
             v_Dsa.Fill(v_Dsd)
         Catch ex As Exception
-
+            Return "N"
         End Try
 
         ' Callers get "S" or "N", not a Boolean.
