@@ -20,6 +20,7 @@ Public Class frmDialogo
             btnFinalizar.Enabled = False
         End If
 
+        ret = "C"
         Me.ShowDialog()
         Return ret
     End Function
