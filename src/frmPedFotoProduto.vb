@@ -18,7 +18,7 @@ Public Class frmPedFotoProduto
             End If
 
 
-            Dim strFotoProd As String = ""
+            Dim strFotoProd As String = RetornoImagens
             Dim strFotoDefault As String = strFotoProd
             strFotoProd &= "\" & CodProduto & ".jpg"
             strFotoDefault &= "\null.jpg"
@@ -108,9 +108,9 @@ Public Class frmPedFotoProduto
         i *= 1.5
         g *= 1.5
 
+        pbImagemProduto.SizeMode = PictureBoxSizeMode.Zoom
         pbImagemProduto.Width = i
         pbImagemProduto.Height = g
-        pbImagemProduto.SizeMode = PictureBoxSizeMode.Zoom
 
 
         ' Shrinks by 10% per pass until it fits the working area less 80 px, e.g. width 1400 on a
