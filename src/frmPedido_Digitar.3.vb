@@ -445,7 +445,7 @@ Partial Public Class frmPedido_Digitar
 
                 ' For an existing order, quantity and discount are copied from its first matching
                 ' item. The match is on product, package size and order code, read from the client
-                ' connection. Any error leaves the row with no quantity.
+                ' connection. Any error aborts the product load.
                 If Not Create_Carrinho Then
 
                     Try
@@ -465,6 +465,7 @@ Partial Public Class frmPedido_Digitar
 
                         End If
                     Catch ex As Exception
+                        Throw
                     End Try
 
                 End If
