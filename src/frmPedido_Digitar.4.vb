@@ -117,6 +117,9 @@ Partial Public Class frmPedido_Digitar
                 comandoCM.Parameters.AddWithValue("?", selecionado.TabelaSelecionada)
                 ret_ObjBD = comandoCM.ExecuteScalar
             Catch ex As Exception
+                MessageBox.Show(ex.Message, NomedoPrograma, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                LogErro("Erro ao carregar percentual do produto. Erro: " & ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -206,9 +209,9 @@ Partial Public Class frmPedido_Digitar
         If cboCategorias.Text <> "Todas as Categorias" Then
             cboCategorias.BackColor = SystemColors.Window
             If filtroCombos = String.Empty Then
-                filtroCombos = "(categoria like '*" & cboCategorias.Text & "*')"
+                filtroCombos = "(categoria like '*" & cboCategorias.Text.Replace("'", "''") & "*')"
             Else
-                filtroCombos = filtroCombos & "and (categoria like '*" & cboCategorias.Text & "*')"
+                filtroCombos = filtroCombos & "and (categoria like '*" & cboCategorias.Text.Replace("'", "''") & "*')"
             End If
         Else
             cboCategorias.BackColor = SystemColors.Info
@@ -257,7 +260,7 @@ Partial Public Class frmPedido_Digitar
             ' Each space-separated word must appear in the description, for example "cabo usb"
             ' becomes descricao like '*cabo*' and descricao like '*usb*'. Repeated spaces produce
             ' empty words, which become like '**' and match everything.
-            Dim vetor() As String = s.Split(New Char() {" "c})
+            Dim vetor() As String = s.Replace("*", " ").Replace("%", " ").Split(New Char() {" "c})
 
             Dim filtroDescricao As String = String.Empty
             Dim filtroDescricaoDetalhada As String = String.Empty
@@ -279,7 +282,7 @@ Partial Public Class frmPedido_Digitar
             ' Numeric text also matches cod_produto exactly. The combo conditions are joined only
             ' to the description branches, so a code or barcode match shows even outside the
             ' selected category, supplier, promotion or balance.
-            If IsNumeric(txtPesquisar.Text) Then
+            If IsNumeric(txtPesquisar.Text) AndAlso Long.TryParse(txtPesquisar.Text, Nothing) Then
                 If filtroCombos = String.Empty Then
                     filtroTexto = "(cod_produto = " & txtPesquisar.Text & ") or (" & filtroDescricao & ") or (" & filtroDescricaoDetalhada & ") or (cod_barras = '" & txtPesquisar.Text & "')"
                 Else
@@ -545,9 +548,11 @@ Partial Public Class frmPedido_Digitar
 
         End If
 
-        ' Every click, in any column, ends by editing qtde on the selected row.
-        dtgvProdutos.CurrentCell = dtgvProdutos.Rows(dtgvProdutos.SelectedRows(0).Index).Cells("qtde")
-        dtgvProdutos.BeginEdit(True)
+        ' Every click, in any column, ends by editing qtde on the selected row, when there is one.
+        If dtgvProdutos.SelectedRows.Count > 0 Then
+            dtgvProdutos.CurrentCell = dtgvProdutos.Rows(dtgvProdutos.SelectedRows(0).Index).Cells("qtde")
+            dtgvProdutos.BeginEdit(True)
+        End If
     End Sub
 
     ''' <summary>
