@@ -211,9 +211,11 @@ Partial Public Class frmPedido_Digitar
                 Dim cmdUp As OleDbCommand = AtualizacaoWS.Command(sql, ConexãoBD_Cliente.RetConexão)
                 cmdUp.ExecuteNonQuery()
             Catch ex As Exception
-                ' Errors are only logged, so the form still closes with the order in its previous
-                ' state.
+                ' Errors are logged and shown, and the form stays open with the order in its
+                ' previous state.
                 LogErro("Erro ao Finalizar o pedido " & Me.txtPedido.Text)
+                MessageBox.Show("Erro ao Finalizar o pedido " & Me.txtPedido.Text & vbCrLf & ex.Message)
+                e.Cancel = True
             End Try
 
         ElseIf res = "S" Then
