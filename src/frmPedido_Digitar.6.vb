@@ -6,11 +6,13 @@ Partial Public Class frmPedido_Digitar
 
     Private Sub dtgvProdutos_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles dtgvProdutos.CellParsing
         If e.RowIndex >= 0 Then
-            ' This counts the raw characters before non-digits are stripped, so "1.000" (five
-            ' characters) is rejected even though it is 1000. Exit Sub also skips the final
+            ' This counts only the digits, so "1.000" is accepted as 1000. A rejected entry
+            ' keeps the cell's previous value. Exit Sub also skips the final
             ' DefiniIdiomaDoAPP2 call and the reset of NumeroDaLinha.
-            If e.ColumnIndex = qtde.Index And e.Value.ToString.Length > 4 Then
+            If e.ColumnIndex = qtde.Index And Regex.Replace(e.Value.ToString, "[^0-9]", "").Length > 4 Then
                 MessageBox.Show("A quantidade não pode ser maior que 9.999 itens.", "Verfique", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                e.Value = dtgvProdutos(e.ColumnIndex, e.RowIndex).Value
+                e.ParsingApplied = True
                 Exit Sub
             Else
                 Dim Desconto As Double = 0
@@ -22,6 +24,7 @@ Partial Public Class frmPedido_Digitar
                 If dtgvProdutos.Columns(e.ColumnIndex).Name = qtde.Name And Not Bloqueado Then
                     Dim Altera As Boolean = True
                     NumeroDaLinha = e.RowIndex
+                    Dim ValorAnterior As Object = dtgvProdutos(e.ColumnIndex, e.RowIndex).Value
                     Dim NewData As String = CType(e.Value, String)
                     'Creio que este regex serve apenas para números
                     NewData = Regex.Replace(NewData, "[^0-9]", "")
@@ -109,17 +112,27 @@ Partial Public Class frmPedido_Digitar
                         End If
 
                         ' The order's change date is only written if the item write succeeds,
-                        ' because both are in the same Try. Any failure is only shown to the user
-                        ' and the grid is still recalculated.
+                        ' because both are in the same Try. A failure is shown to the user; if the
+                        ' item itself was not written, the cell keeps its previous value and the
+                        ' grid is not recalculated.
+                        Dim Gravado As Boolean = False
                         Try
                             'Update ou Insert de item
                             Dim comm As OleDbCommand = ComandoComParametros(Query, Valores)
                             comm.ExecuteNonQuery()
+                            Gravado = True
                             'update data de ultima alteração
                             Dim commUpdatedata As OleDbCommand = ComandoComParametros(SQL_AlterData, DataAlteracao, CInt(txtPedido.Text))
                             commUpdatedata.ExecuteNonQuery()
                         Catch ex As Exception
                             MessageBox.Show(ex.Message)
+                            If Not Gravado Then
+                                principal.DefiniIdiomaDoAPP2()
+                                e.Value = ValorAnterior
+                                e.ParsingApplied = True
+                                dtgvProdutos(e.ColumnIndex, e.RowIndex).Value = ValorAnterior
+                                Exit Sub
+                            End If
                         End Try
                         principal.DefiniIdiomaDoAPP2()
                     Else
@@ -160,16 +173,22 @@ Partial Public Class frmPedido_Digitar
                     e.Value = 0
                 End If
 
-                ' A selected row is required here. Focus goes back to its quantity cell in edit
-                ' mode, ready for the next entry.
-                dtgvProdutos.CurrentCell = dtgvProdutos.Rows(dtgvProdutos.SelectedRows(0).Index).Cells("qtde")
-                dtgvProdutos.BeginEdit(True)
+                ' Once parsing has finished, focus goes back to the edited row's quantity cell in
+                ' edit mode, ready for the next entry.
+                Me.BeginInvoke(New Action(Of Integer)(AddressOf FocaQuantidade), e.RowIndex)
 
             End If
         End If
         principal.DefiniIdiomaDoAPP2()
         ' -1 means no row is being parsed.
         NumeroDaLinha = -1
+    End Sub
+
+    Private Sub FocaQuantidade(ByVal linha As Integer)
+        If linha >= 0 AndAlso linha < dtgvProdutos.Rows.Count Then
+            dtgvProdutos.CurrentCell = dtgvProdutos.Rows(linha).Cells("qtde")
+            dtgvProdutos.BeginEdit(True)
+        End If
     End Sub
 
     ''' <summary>
