@@ -6,250 +6,258 @@ Partial Public Class frmPedido_Digitar
     Public Sub AtualizaPedido(ByVal Cod_pedidope As Integer)
         ' This call is paired with DefiniIdiomaDoAPP2 at the end of the method.
         principal.RestauraIdiomadoAPP2()
-        Dim Strp_Produtos As String = "select p.cod_produto, " & _
-                                "p.cod_familia, " & _
-                                "p.espec_detalhada_prod, " & _
-                                "p.descricao, " & _
-                                "p.dt_inclusao, " & _
-                                "p.cod_fornec, " & _
-                                "p.Categoria, " & _
-                                "p.cod_barras, " & _
-                                "p.promocionado, " & _
-                                "p.qtd_embvenda, " & _
-                                "p.tp_embalagem, " & _
-                                "p.qtde_est, " & _
-                                "p.preco * " + (parametros.selecionado.PercentualdeAjuste).Replace(",", ".") + " + p.acrescimo as preco, " & _
-                                "p.desconto, " & _
-                                "p.cod_cliente, " & _
-                                "p.cod_tabela, " & _
-                                "null as casadinha, " & _
-                                "x.qtd_solicitada as qtd_solicitada " & _
-                                "from dpcv_prod p, valbera_peditem x " & _
-                                "where p.cod_cliente = " & parametros.selecionado.CLienteSelecionado & " and" & _
-                                " x.cod_produto = p.cod_produto and" & _
-                                " x.qtd_embvenda = p.qtd_embvenda and " & _
-                                " x.cod_pedidope = " & Cod_pedidope & " and " & _
-                                "p.cod_tabela = " & parametros.selecionado.TabelaSelecionada & _
-                                " order by p.descricao asc"
-
-        ' Reads one row per saved item of the order. The literal columns only give the table these
-        ' columns, with a text or numeric type, so the remote values can be written into them
-        ' below.
-        Strp_Produtos = "select x.cod_produto," & vbCrLf & _
-                                "       0 as cod_familia," & vbCrLf & _
-                                "       '' as espec_detalhada_prod," & vbCrLf & _
-                                "       '' as descricao," & vbCrLf & _
-                                "       '' as dt_inclusao," & vbCrLf & _
-                                "       0 as cod_fornec," & vbCrLf & _
-                                "       '' as Categoria," & vbCrLf & _
-                                "       '' as cod_barras," & vbCrLf & _
-                                "       '' as promocionado," & vbCrLf & _
-                                "       x.qtd_embvenda as qtd_embvenda," & vbCrLf & _
-                                "       '' as tp_embalagem," & vbCrLf & _
-                                "       0 as qtde_est," & vbCrLf & _
-                                "       1.11 as preco," & vbCrLf & _
-                                "       1.11 as desconto," & vbCrLf & _
-                                "       0 as cod_cliente," & vbCrLf & _
-                                "       0 as cod_tabela," & vbCrLf & _
-                                "       '' as casadinha," & vbCrLf & _
-                                "       x.qtd_solicitada as qtd_solicitada" & vbCrLf & _
-                                "  from valbera_peditem x" & vbCrLf & _
-                                " where x.cod_pedidope =  " & Cod_pedidope
-        ''Botar de novo os valores para os produtos
-        Dim dtable As New DataTable
-        Dim DataAdapter As OleDbDataAdapter = AtualizacaoWS.DataAdapter(Strp_Produtos, principal.ConexãoBD_Cliente.RetConexão())
-        DataAdapter.Fill(dtable)
-        ' Makes one remote query per item. If the product isn't found remotely, the row keeps the
-        ' literal values from the query above, such as preco 1.11.
-        For I As Integer = 0 To dtable.Rows.Count - 1
-            Try
-
-                ' The adjustment percentage has its comma turned into a dot so SQL reads it as a
-                ' decimal. Example: "1,05" with preco 10 and acrescimo 0.5 gives 10 * 1.05 + 0.5 =
-                ' 11.00.
-                Dim strQuery As String = "select p.cod_produto," & vbCrLf & _
-                       "       p.cod_familia," & vbCrLf & _
-                       "       p.espec_detalhada_prod," & vbCrLf & _
-                       "       p.descricao," & vbCrLf & _
-                       "       p.dt_inclusao," & vbCrLf & _
-                       "       p.cod_fornec," & vbCrLf & _
-                       "       p.Categoria," & vbCrLf & _
-                       "       p.cod_barras," & vbCrLf & _
-                       "       p.promocionado," & vbCrLf & _
-                       "       p.qtd_embvenda," & vbCrLf & _
-                       "       p.tp_embalagem," & vbCrLf & _
-                       "       p.qtde_est," & vbCrLf & _
-                       "       p.preco * " + (parametros.selecionado.PercentualdeAjuste).Replace(",", ".") + " + p.acrescimo as preco,        p.desconto," & vbCrLf & _
-                       "       p.cod_cliente," & vbCrLf & _
-                       "       p.cod_tabela" & vbCrLf & _
-                       "  from dpcv_prod p" & vbCrLf & _
-                       " where p.cod_cliente = " & parametros.selecionado.CLienteSelecionado & vbCrLf & _
-                       "   and p.cod_produto = " & dtable.Rows(I)("cod_produto") & vbCrLf & _
-                       "   and p.qtd_embvenda = " & dtable.Rows(I)("qtd_embvenda") & vbCrLf & _
-                       "   and p.cod_tabela = " & parametros.selecionado.TabelaSelecionada
-
-                Dim DataAdapterRemoto As New OleDbDataAdapter(strQuery, principal.ConexãoBD_Remoto.RetConexão())
-                Dim Dt As New DataTable
-                DataAdapterRemoto.Fill(Dt)
-                If Dt.Rows.Count > 0 Then
-
-                    dtable.Rows(I)("cod_familia") = Dt.Rows(0)("cod_familia")
-                    dtable.Rows(I)("espec_detalhada_prod") = Dt.Rows(0)("espec_detalhada_prod").ToString
-                    dtable.Rows(I)("descricao") = Dt.Rows(0)("descricao")
-                    dtable.Rows(I)("dt_inclusao") = Dt.Rows(0)("dt_inclusao")
-                    dtable.Rows(I)("cod_fornec") = Dt.Rows(0)("cod_fornec")
-                    dtable.Rows(I)("Categoria") = Dt.Rows(0)("categoria")
-                    dtable.Rows(I)("cod_barras") = Dt.Rows(0)("cod_barras")
-                    dtable.Rows(I)("promocionado") = Dt.Rows(0)("promocionado")
-                    dtable.Rows(I)("qtd_embvenda") = Dt.Rows(0)("qtd_embvenda")
-                    dtable.Rows(I)("tp_embalagem") = Dt.Rows(0)("tp_embalagem")
-                    dtable.Rows(I)("qtde_est") = Dt.Rows(0)("qtde_est")
-                    dtable.Rows(I)("preco") = CDec(Dt.Rows(0)("preco"))
-                    dtable.Rows(I)("desconto") = Dt.Rows(0)("desconto")
-                    dtable.Rows(I)("cod_cliente") = Dt.Rows(0)("cod_cliente")
-                    dtable.Rows(I)("cod_tabela") = Dt.Rows(0)("cod_tabela")
-                End If
-            Catch ex As Exception
-                dtable.Rows(I)("cod_familia") = 0
-                dtable.Rows(I)("espec_detalhada_prod") = "Produto não encontrado"
-                dtable.Rows(I)("descricao") = "Produto não encontrado"
-            End Try
-
-        Next
-
-        dtable.Columns.Add("st", System.Type.GetType("System.Decimal"))
-        dtable.Columns.Add("precoliquido", System.Type.GetType("System.Decimal"))
-        For x As Integer = 0 To dtable.Rows.Count - 1
-            Dim inf As inf_dm_st = Dados_St(dtable.Rows(x)("cod_produto").ToString)
-            ' With tp_aplica_base "S", ST comes from the fixed base and not from the price.
-            ' Example: base 50 and aliquota 18 give st 9; with preco 10 and desconto 1,
-            ' precoliquido is 18.
-            If inf.tp_aplica_base = "S" Then
-                dtable.Rows(x)("st") = ((inf.base_calculo * inf.aliquota_st_bc) / 100)
-                dtable.Rows(x)("precoliquido") = ((((inf.base_calculo * inf.aliquota_st_bc) / 100) + dtable.Rows(x)("preco")) - dtable.Rows(x)("desconto"))
-            Else
-                ' Here ST is a percentage of the price. Example: percentual 10, preco 20 and
-                ' desconto 2 give st 2 and precoliquido 20.
-                dtable.Rows(x)("st") = (inf.percentual * dtable.Rows(x)("preco")) / 100
-                dtable.Rows(x)("precoliquido") = (((inf.percentual * dtable.Rows(x)("preco")) / 100) + dtable.Rows(x)("preco")) - dtable.Rows(x)("desconto")
-            End If
-
-            ' Counts the bundle offers for this product, limited to the selected company and
-            ' segment. The count goes into the casadinha column.
-            Dim strCasadinha As String = "select count(*) as qtde" & vbCrLf & _
-                                "  from valbera_casadinhaempresa e, valbera_casadinhapro pro, valbera_casadinhapre pre" & vbCrLf & _
-                                " Where pre.cod_bonif = pro.cod_bonif" & vbCrLf & _
-                                "   and e.cod_bonif = pro.cod_bonif" & vbCrLf & _
-                                "   and pro.cod_produto = " & dtable.Rows(x)("cod_produto") & vbCrLf & _
-                                "   and e.Cod_empresa = " & parametros.selecionado.EmpresaSelecionada & vbCrLf & _
-                                "   and e.cod_segmento = " & parametros.selecionado.SegmentoSelecionado
-
-            Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strCasadinha, principal.ConexãoBD_Remoto.RetConexão())
-            dtable.Rows(x)("casadinha") = OcmData.ExecuteScalar
-        Next
-        If dtable.Rows.Count > 0 Then
-            Dim strUpdate As String = String.Empty
-            Dim strUpdateItens As String = String.Empty
-            Dim IDXAuxItem As Integer = 0
-            ' The header is updated before the items, and both sit in the same Try. If the header
-            ' update fails, no item is updated.
-            strUpdate = "update valbera_pedcab set cod_tabela = " & parametros.selecionado.TabelaSelecionada & ", data_altecacao = '" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & "', cod_cliente = " & parametros.selecionado.CLienteSelecionado & ", cod_empresa = " & parametros.selecionado.EmpresaSelecionada & ", cod_formapgto = " & parametros.selecionado.FormaSelecionada & ", cod_prazo = " & parametros.selecionado.CondiçãoSelecionada & ", cod_segmento = " & parametros.selecionado.SegmentoSelecionado & ", cod_representante = " & parametros.selecionado.RepresentanteSelecionado & " where cod_pedidope = " & Cod_pedidope
-            Try
-                Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUpdate, principal.ConexãoBD_Cliente.RetConexão())
-                OcmData.ExecuteNonQuery()
-                While IDXAuxItem < dtable.Rows.Count
-                    ' OleDb ignores parameter names and binds each "?" by position, so the
-                    ' AddWithValue calls below must stay in the same order as the placeholders in
-                    ' this statement.
-                    strUpdateItens = "Update valbera_peditem set cod_empresa = " & parametros.selecionado.EmpresaSelecionada & ", cod_cliente = " & parametros.selecionado.CLienteSelecionado & ", cod_tabela = " & parametros.selecionado.TabelaSelecionada & ", valor = ?, " & "desconto = ?, " & "icmsst = ?, " & "valoratendido = ?, " & "descontoatendido = ?, " & "icmsstatendido = ? " & "Where cod_pedidope = ? and cod_produto = ?"
-                    ' A failure on one item is shown and the loop goes on with the next item.
-                    Try
-                        OcmData = AtualizacaoWS.Command(strUpdateItens, principal.ConexãoBD_Cliente.RetConexão())
-                        ' Values are passed as text. The "atendido" columns get the same price,
-                        ' discount and ST as valor, desconto and icmsst.
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("preco").ToString)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("desconto").ToString)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("st").ToString)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("preco").ToString)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("desconto").ToString)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("st").ToString)
-                        ' Items are matched by the text in txtPedido, while the other statements
-                        ' use Cod_pedidope. The two must hold the same order number.
-                        OcmData.Parameters.AddWithValue("?", txtPedido.Text)
-                        OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("cod_produto"))
-                        OcmData.ExecuteNonQuery()
-                    Catch ex As Exception
-                        MessageBox.Show("erro ao alterar itens: " & ex.Message)
-                    End Try
-                    IDXAuxItem += 1
-                End While
-            Catch ex As Exception
-                MessageBox.Show("erro ao alterar cabeçalho: " & ex.Message)
-            End Try
-        End If
-        'verifica se tem condição com tabela de preço especial para que ao editar o item ele fique incluso
         Try
-            Dim dta As New DataTable
-            Dim strUapdate As String = "update valbera_peditem i set i.incluido = 'S' where i.cod_pedidope = " & Cod_pedidope
-            Dim strUapdateNão As String = "update valbera_peditem i set i.incluido = 'N' where i.cod_pedidope = " & Cod_pedidope
-            Dim _StrUpdateItem As String = String.Empty
-            ' Checks whether the payment condition lists any product-specific entries. If it has
-            ' none, every item is marked included.
-            Dim Da As OleDbDataAdapter = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
-                                                            "  FROM valbera_condicaopgto_espec" & vbCrLf & _
-                                                            " WHERE cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod <> 0", principal.ConexãoBD_Remoto.RetConexão)
-            Da.Fill(dta)
-            ' The count arrives as text, and VB converts it to a number for this comparison.
-            If dta.Rows.Count > 0 AndAlso dta.Rows(0).Item(0).ToString > 0 Then
-                ' Every item is first set to 'N'. Only items that match the condition below are
-                ' set back to 'S'.
-                Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUapdateNão, principal.ConexãoBD_Cliente.RetConexão())
-                OcmData.ExecuteNonQuery()
-                For idx As Integer = 0 To dtable.Rows.Count - 1
-                    dta = New DataTable
-                    Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
-                                                                            "  FROM valbera_condicaopgto_espec" & vbCrLf & _
-                                                                            " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_produto").ToString & " and codprodtipo = 'PRO')", principal.ConexãoBD_Remoto.RetConexão())
-                    Da.Fill(dta)
-                    ' Matching goes from product ('PRO') to supplier ('FOR') to family ('FAM').
-                    ' Each broader lookup runs only when the one before it found nothing.
-                    If dta.Rows(0).Item(0).ToString = 0 Then
-                        dta = New DataTable
-                        Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
-                                                                                "  FROM valbera_condicaopgto_espec" & vbCrLf & _
-                                                                                " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_fornec").ToString & " and codprodtipo = 'FOR')", principal.ConexãoBD_Remoto.RetConexão())
-                        Da.Fill(dta)
+            Dim Strp_Produtos As String = "select p.cod_produto, " & _
+                                    "p.cod_familia, " & _
+                                    "p.espec_detalhada_prod, " & _
+                                    "p.descricao, " & _
+                                    "p.dt_inclusao, " & _
+                                    "p.cod_fornec, " & _
+                                    "p.Categoria, " & _
+                                    "p.cod_barras, " & _
+                                    "p.promocionado, " & _
+                                    "p.qtd_embvenda, " & _
+                                    "p.tp_embalagem, " & _
+                                    "p.qtde_est, " & _
+                                    "p.preco * " + (parametros.selecionado.PercentualdeAjuste).Replace(",", ".") + " + p.acrescimo as preco, " & _
+                                    "p.desconto, " & _
+                                    "p.cod_cliente, " & _
+                                    "p.cod_tabela, " & _
+                                    "null as casadinha, " & _
+                                    "x.qtd_solicitada as qtd_solicitada " & _
+                                    "from dpcv_prod p, valbera_peditem x " & _
+                                    "where p.cod_cliente = " & parametros.selecionado.CLienteSelecionado & " and" & _
+                                    " x.cod_produto = p.cod_produto and" & _
+                                    " x.qtd_embvenda = p.qtd_embvenda and " & _
+                                    " x.cod_pedidope = " & Cod_pedidope & " and " & _
+                                    "p.cod_tabela = " & parametros.selecionado.TabelaSelecionada & _
+                                    " order by p.descricao asc"
+
+            ' Reads one row per saved item of the order. The literal columns only give the table these
+            ' columns, with a text or numeric type, so the remote values can be written into them
+            ' below.
+            Strp_Produtos = "select x.cod_produto," & vbCrLf & _
+                                    "       0 as cod_familia," & vbCrLf & _
+                                    "       '' as espec_detalhada_prod," & vbCrLf & _
+                                    "       '' as descricao," & vbCrLf & _
+                                    "       '' as dt_inclusao," & vbCrLf & _
+                                    "       0 as cod_fornec," & vbCrLf & _
+                                    "       '' as Categoria," & vbCrLf & _
+                                    "       '' as cod_barras," & vbCrLf & _
+                                    "       '' as promocionado," & vbCrLf & _
+                                    "       x.qtd_embvenda as qtd_embvenda," & vbCrLf & _
+                                    "       '' as tp_embalagem," & vbCrLf & _
+                                    "       0 as qtde_est," & vbCrLf & _
+                                    "       1.11 as preco," & vbCrLf & _
+                                    "       1.11 as desconto," & vbCrLf & _
+                                    "       0 as cod_cliente," & vbCrLf & _
+                                    "       0 as cod_tabela," & vbCrLf & _
+                                    "       '' as casadinha," & vbCrLf & _
+                                    "       x.qtd_solicitada as qtd_solicitada" & vbCrLf & _
+                                    "  from valbera_peditem x" & vbCrLf & _
+                                    " where x.cod_pedidope =  " & Cod_pedidope
+            ''Botar de novo os valores para os produtos
+            Dim dtable As New DataTable
+            Dim DataAdapter As OleDbDataAdapter = AtualizacaoWS.DataAdapter(Strp_Produtos, principal.ConexãoBD_Cliente.RetConexão())
+            DataAdapter.Fill(dtable)
+            Dim Encontrado(dtable.Rows.Count - 1) As Boolean
+            ' Makes one remote query per item. If the product isn't found remotely, the row keeps the
+            ' literal values from the query above, such as preco 1.11.
+            For I As Integer = 0 To dtable.Rows.Count - 1
+                Try
+
+                    ' The adjustment percentage has its comma turned into a dot so SQL reads it as a
+                    ' decimal. Example: "1,05" with preco 10 and acrescimo 0.5 gives 10 * 1.05 + 0.5 =
+                    ' 11.00.
+                    Dim strQuery As String = "select p.cod_produto," & vbCrLf & _
+                           "       p.cod_familia," & vbCrLf & _
+                           "       p.espec_detalhada_prod," & vbCrLf & _
+                           "       p.descricao," & vbCrLf & _
+                           "       p.dt_inclusao," & vbCrLf & _
+                           "       p.cod_fornec," & vbCrLf & _
+                           "       p.Categoria," & vbCrLf & _
+                           "       p.cod_barras," & vbCrLf & _
+                           "       p.promocionado," & vbCrLf & _
+                           "       p.qtd_embvenda," & vbCrLf & _
+                           "       p.tp_embalagem," & vbCrLf & _
+                           "       p.qtde_est," & vbCrLf & _
+                           "       p.preco * " + (parametros.selecionado.PercentualdeAjuste).Replace(",", ".") + " + p.acrescimo as preco,        p.desconto," & vbCrLf & _
+                           "       p.cod_cliente," & vbCrLf & _
+                           "       p.cod_tabela" & vbCrLf & _
+                           "  from dpcv_prod p" & vbCrLf & _
+                           " where p.cod_cliente = " & parametros.selecionado.CLienteSelecionado & vbCrLf & _
+                           "   and p.cod_produto = " & dtable.Rows(I)("cod_produto") & vbCrLf & _
+                           "   and p.qtd_embvenda = " & dtable.Rows(I)("qtd_embvenda") & vbCrLf & _
+                           "   and p.cod_tabela = " & parametros.selecionado.TabelaSelecionada
+
+                    Dim DataAdapterRemoto As New OleDbDataAdapter(strQuery, principal.ConexãoBD_Remoto.RetConexão())
+                    Dim Dt As New DataTable
+                    DataAdapterRemoto.Fill(Dt)
+                    If Dt.Rows.Count > 0 Then
+                        Encontrado(I) = True
+
+                        dtable.Rows(I)("cod_familia") = Dt.Rows(0)("cod_familia")
+                        dtable.Rows(I)("espec_detalhada_prod") = Dt.Rows(0)("espec_detalhada_prod").ToString
+                        dtable.Rows(I)("descricao") = Dt.Rows(0)("descricao")
+                        dtable.Rows(I)("dt_inclusao") = Dt.Rows(0)("dt_inclusao")
+                        dtable.Rows(I)("cod_fornec") = Dt.Rows(0)("cod_fornec")
+                        dtable.Rows(I)("Categoria") = Dt.Rows(0)("categoria")
+                        dtable.Rows(I)("cod_barras") = Dt.Rows(0)("cod_barras")
+                        dtable.Rows(I)("promocionado") = Dt.Rows(0)("promocionado")
+                        dtable.Rows(I)("qtd_embvenda") = Dt.Rows(0)("qtd_embvenda")
+                        dtable.Rows(I)("tp_embalagem") = Dt.Rows(0)("tp_embalagem")
+                        dtable.Rows(I)("qtde_est") = Dt.Rows(0)("qtde_est")
+                        dtable.Rows(I)("preco") = CDec(Dt.Rows(0)("preco"))
+                        dtable.Rows(I)("desconto") = Dt.Rows(0)("desconto")
+                        dtable.Rows(I)("cod_cliente") = Dt.Rows(0)("cod_cliente")
+                        dtable.Rows(I)("cod_tabela") = Dt.Rows(0)("cod_tabela")
                     End If
-                    If dta.Rows(0).Item(0).ToString = 0 Then
-                        dta = New DataTable
-                        Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
-                                                                                "  FROM valbera_condicaopgto_espec" & vbCrLf & _
-                                                                                " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_familia").ToString & " and codprodtipo = 'FAM')", principal.ConexãoBD_Remoto.RetConexão())
-                        Da.Fill(dta)
-                    End If
-                    ' dta holds the result of the last lookup that ran, so any one of the three
-                    ' levels can include the item.
-                    If dta.Rows(0).Item(0).ToString > 0 Then
-                        _StrUpdateItem = "Update valbera_peditem set incluido = 'S' Where cod_pedidope = " & Cod_pedidope & " and cod_produto = ?"
-                        Try
-                            OcmData = AtualizacaoWS.Command(_StrUpdateItem, principal.ConexãoBD_Cliente.RetConexão())
-                            OcmData.Parameters.AddWithValue("?", dtable.Rows(idx)("cod_produto"))
-                            OcmData.ExecuteNonQuery()
-                        Catch ex As Exception
-                            MessageBox.Show("erro ao alterar itens: " & ex.Message)
-                        End Try
-                    End If
-                Next
-            Else
-                Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUapdate, principal.ConexãoBD_Cliente.RetConexão())
-                OcmData.ExecuteNonQuery()
+                Catch ex As Exception
+                    dtable.Rows(I)("cod_familia") = 0
+                    dtable.Rows(I)("espec_detalhada_prod") = "Produto não encontrado"
+                    dtable.Rows(I)("descricao") = "Produto não encontrado"
+                End Try
+
+            Next
+
+            dtable.Columns.Add("st", System.Type.GetType("System.Decimal"))
+            dtable.Columns.Add("precoliquido", System.Type.GetType("System.Decimal"))
+            For x As Integer = 0 To dtable.Rows.Count - 1
+                Dim inf As inf_dm_st = Dados_St(dtable.Rows(x)("cod_produto").ToString)
+                ' With tp_aplica_base "S", ST comes from the fixed base and not from the price.
+                ' Example: base 50 and aliquota 18 give st 9; with preco 10 and desconto 1,
+                ' precoliquido is 18.
+                If inf.tp_aplica_base = "S" Then
+                    dtable.Rows(x)("st") = ((inf.base_calculo * inf.aliquota_st_bc) / 100)
+                    dtable.Rows(x)("precoliquido") = ((((inf.base_calculo * inf.aliquota_st_bc) / 100) + dtable.Rows(x)("preco")) - dtable.Rows(x)("desconto"))
+                Else
+                    ' Here ST is a percentage of the price. Example: percentual 10, preco 20 and
+                    ' desconto 2 give st 2 and precoliquido 20.
+                    dtable.Rows(x)("st") = (inf.percentual * dtable.Rows(x)("preco")) / 100
+                    dtable.Rows(x)("precoliquido") = (((inf.percentual * dtable.Rows(x)("preco")) / 100) + dtable.Rows(x)("preco")) - dtable.Rows(x)("desconto")
+                End If
+
+                ' Counts the bundle offers for this product, limited to the selected company and
+                ' segment. The count goes into the casadinha column.
+                Dim strCasadinha As String = "select count(*) as qtde" & vbCrLf & _
+                                    "  from valbera_casadinhaempresa e, valbera_casadinhapro pro, valbera_casadinhapre pre" & vbCrLf & _
+                                    " Where pre.cod_bonif = pro.cod_bonif" & vbCrLf & _
+                                    "   and e.cod_bonif = pro.cod_bonif" & vbCrLf & _
+                                    "   and pro.cod_produto = " & dtable.Rows(x)("cod_produto") & vbCrLf & _
+                                    "   and e.Cod_empresa = " & parametros.selecionado.EmpresaSelecionada & vbCrLf & _
+                                    "   and e.cod_segmento = " & parametros.selecionado.SegmentoSelecionado
+
+                Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strCasadinha, principal.ConexãoBD_Remoto.RetConexão())
+                dtable.Rows(x)("casadinha") = OcmData.ExecuteScalar
+            Next
+            If dtable.Rows.Count > 0 Then
+                Dim strUpdate As String = String.Empty
+                Dim strUpdateItens As String = String.Empty
+                Dim IDXAuxItem As Integer = 0
+                ' The header is updated before the items, and both sit in the same Try. If the header
+                ' update fails, no item is updated.
+                strUpdate = "update valbera_pedcab set cod_tabela = " & parametros.selecionado.TabelaSelecionada & ", data_altecacao = '" & Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & "', cod_cliente = " & parametros.selecionado.CLienteSelecionado & ", cod_empresa = " & parametros.selecionado.EmpresaSelecionada & ", cod_formapgto = " & parametros.selecionado.FormaSelecionada & ", cod_prazo = " & parametros.selecionado.CondiçãoSelecionada & ", cod_segmento = " & parametros.selecionado.SegmentoSelecionado & ", cod_representante = " & parametros.selecionado.RepresentanteSelecionado & " where cod_pedidope = " & Cod_pedidope
+                Try
+                    Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUpdate, principal.ConexãoBD_Cliente.RetConexão())
+                    OcmData.ExecuteNonQuery()
+                    While IDXAuxItem < dtable.Rows.Count
+                        ' OleDb ignores parameter names and binds each "?" by position, so the
+                        ' AddWithValue calls below must stay in the same order as the placeholders in
+                        ' this statement.
+                        strUpdateItens = "Update valbera_peditem set cod_empresa = " & parametros.selecionado.EmpresaSelecionada & ", cod_cliente = " & parametros.selecionado.CLienteSelecionado & ", cod_tabela = " & parametros.selecionado.TabelaSelecionada & ", valor = ?, " & "desconto = ?, " & "icmsst = ?, " & "valoratendido = ?, " & "descontoatendido = ?, " & "icmsstatendido = ? " & "Where cod_pedidope = ? and cod_produto = ?"
+                        ' A failure on one item is shown and the loop goes on with the next item.
+                        ' Items not found remotely keep their saved values.
+                        If Encontrado(IDXAuxItem) Then
+                            Try
+                                OcmData = AtualizacaoWS.Command(strUpdateItens, principal.ConexãoBD_Cliente.RetConexão())
+                                ' Values are passed as text. The "atendido" columns get the same price,
+                                ' discount and ST as valor, desconto and icmsst.
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("preco").ToString)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("desconto").ToString)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("st").ToString)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("preco").ToString)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("desconto").ToString)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("st").ToString)
+                                ' Items are matched by the text in txtPedido, while the other statements
+                                ' use Cod_pedidope. The two must hold the same order number.
+                                OcmData.Parameters.AddWithValue("?", txtPedido.Text)
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(IDXAuxItem)("cod_produto"))
+                                OcmData.ExecuteNonQuery()
+                            Catch ex As Exception
+                                MessageBox.Show("erro ao alterar itens: " & ex.Message)
+                            End Try
+                        End If
+                        IDXAuxItem += 1
+                    End While
+                Catch ex As Exception
+                    MessageBox.Show("erro ao alterar cabeçalho: " & ex.Message)
+                End Try
             End If
+            'verifica se tem condição com tabela de preço especial para que ao editar o item ele fique incluso
+            Try
+                Dim dta As New DataTable
+                Dim strUapdate As String = "update valbera_peditem i set i.incluido = 'S' where i.cod_pedidope = " & Cod_pedidope
+                Dim strUapdateNão As String = "update valbera_peditem i set i.incluido = 'N' where i.cod_pedidope = " & Cod_pedidope
+                Dim _StrUpdateItem As String = String.Empty
+                ' Checks whether the payment condition lists any product-specific entries. If it has
+                ' none, every item is marked included.
+                Dim Da As OleDbDataAdapter = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
+                                                                "  FROM valbera_condicaopgto_espec" & vbCrLf & _
+                                                                " WHERE cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod <> 0", principal.ConexãoBD_Remoto.RetConexão)
+                Da.Fill(dta)
+                ' The count arrives as text, and VB converts it to a number for this comparison.
+                If dta.Rows.Count > 0 AndAlso dta.Rows(0).Item(0).ToString > 0 Then
+                    ' Every item is first set to 'N'. Only items that match the condition below are
+                    ' set back to 'S'.
+                    Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUapdateNão, principal.ConexãoBD_Cliente.RetConexão())
+                    OcmData.ExecuteNonQuery()
+                    For idx As Integer = 0 To dtable.Rows.Count - 1
+                        dta = New DataTable
+                        Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
+                                                                                "  FROM valbera_condicaopgto_espec" & vbCrLf & _
+                                                                                " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_produto").ToString & " and codprodtipo = 'PRO')", principal.ConexãoBD_Remoto.RetConexão())
+                        Da.Fill(dta)
+                        ' Matching goes from product ('PRO') to supplier ('FOR') to family ('FAM').
+                        ' Each broader lookup runs only when the one before it found nothing.
+                        If dta.Rows(0).Item(0).ToString = 0 Then
+                            dta = New DataTable
+                            Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
+                                                                                    "  FROM valbera_condicaopgto_espec" & vbCrLf & _
+                                                                                    " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_fornec").ToString & " and codprodtipo = 'FOR')", principal.ConexãoBD_Remoto.RetConexão())
+                            Da.Fill(dta)
+                        End If
+                        If dta.Rows(0).Item(0).ToString = 0 Then
+                            dta = New DataTable
+                            Da = AtualizacaoWS.DataAdapter("SELECT count(codprodtipo) " & vbCrLf & _
+                                                                                    "  FROM valbera_condicaopgto_espec" & vbCrLf & _
+                                                                                    " WHERE (cod_condicao = " & parametros.selecionado.CondiçãoSelecionada & " and codprod = " & dtable.Rows(idx)("cod_familia").ToString & " and codprodtipo = 'FAM')", principal.ConexãoBD_Remoto.RetConexão())
+                            Da.Fill(dta)
+                        End If
+                        ' dta holds the result of the last lookup that ran, so any one of the three
+                        ' levels can include the item.
+                        If dta.Rows(0).Item(0).ToString > 0 Then
+                            _StrUpdateItem = "Update valbera_peditem set incluido = 'S' Where cod_pedidope = " & Cod_pedidope & " and cod_produto = ?"
+                            Try
+                                OcmData = AtualizacaoWS.Command(_StrUpdateItem, principal.ConexãoBD_Cliente.RetConexão())
+                                OcmData.Parameters.AddWithValue("?", dtable.Rows(idx)("cod_produto"))
+                                OcmData.ExecuteNonQuery()
+                            Catch ex As Exception
+                                MessageBox.Show("erro ao alterar itens: " & ex.Message)
+                            End Try
+                        End If
+                    Next
+                Else
+                    Dim OcmData As OleDbCommand = AtualizacaoWS.Command(strUapdate, principal.ConexãoBD_Cliente.RetConexão())
+                    OcmData.ExecuteNonQuery()
+                End If
 
-        Catch ex As Exception
+            Catch ex As Exception
+                MessageBox.Show("erro ao alterar itens: " & ex.Message)
+            End Try
 
+        Finally
+            principal.DefiniIdiomaDoAPP2()
         End Try
-
-        principal.DefiniIdiomaDoAPP2()
     End Sub
 
 
@@ -398,6 +406,7 @@ Partial Public Class frmPedido_Digitar
     Private Sub btnExibirCasadinhas_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExibirCasadinhas.Click
 
         ' Needs a selected row, because SelectedRows(0) is read here and again below.
+        If dtgvProdutos.SelectedRows.Count = 0 Then Exit Sub
         If Not dtgvProdutos.SelectedRows(0).Index < 0 Then
             Dim _Tem As String = String.Empty
             If frmCasadinha.ExisteCasadinhas(dtgvProdutos.SelectedRows(0).Cells(cod_produto.Name).Value, parametros.selecionado.EmpresaSelecionada, parametros.selecionado.SegmentoSelecionado, _Tem, parametros.selecionado.CLienteSelecionado) Then
