@@ -79,6 +79,6 @@ Partial Public Class frmPedido_Digitar
     ''' Win32 call that asks Windows to bring the window with the given handle to the front; a zero
     ''' result means the request was refused and the window keeps its place.
     ''' </summary>
-    Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As Long) As Long
+    Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As IntPtr) As Integer
 
 End Class
