@@ -79,9 +79,9 @@ Public Class frmPedidosDivergencias
                     Dim dt_itenscliente As New DataTable
                     Dim endereco As String = String.Empty
                     itc.Fill(dt_itenscliente)
-                    If dt_pedidos.Rows.Count > 0 Then
-                        ' When the client query returns no row, Rows(0) throws and the empty Catch
-                        ' leaves razao and endereco blank.
+                    If dt_itenscliente.Rows.Count > 0 Then
+                        ' When the client query returns no row, razao and endereco keep their
+                        ' blank placeholders.
                         dt_pedidos.Rows(intLinha).Item("razao") = dt_itenscliente.Rows(0).Item("razao").ToString()
                         'monta o endereço do cliente.
                         endereco = dt_itenscliente.Rows(0).Item("endereco").ToString() & "(" & dt_itenscliente.Rows(0).Item("bairro").ToString() & ") - " & dt_itenscliente.Rows(0).Item("cidade").ToString() & " / " & dt_itenscliente.Rows(0).Item("uf").ToString()
