@@ -11,7 +11,7 @@ Public Class frmSelecionaInformações
         ' combos auto-select only when they have a single row.
         If selecionado.NãoPerguntarNestaSessão = True Then
             cboCliente.SelectedValue = selecionado.CLienteSelecionado
-            chkPadrão.CheckState = selecionado.NãoPerguntarNestaSessão
+            chkPadrão.Checked = selecionado.NãoPerguntarNestaSessão
         Else
             If Clientes.Rows.Count = 1 Then
                 ' Binding the DataSource already selects index 0. Going through -1 first makes
@@ -154,9 +154,10 @@ Public Class frmSelecionaInformações
 
             If AlterandoDados Then
                 cboTabela.SelectedValue = CLng(selecionado.TabelaSelecionada)
-                ' In restore mode a single row is not auto-selected, only locked. The saved value
-                ' has to match it.
+                ' In restore mode a single row is selected and locked, even when it differs from
+                ' the saved value.
                 If dtTabela.Rows.Count = 1 Then
+                    cboTabela.SelectedIndex = 0
                     cboTabela.Enabled = False
                 Else
                     cboTabela.Enabled = True
@@ -181,6 +182,7 @@ Public Class frmSelecionaInformações
             If AlterandoDados Then
                 cboSegmentos.SelectedValue = CLng(selecionado.SegmentoSelecionado)
                 If dtSegmento.Rows.Count = 1 Then
+                    cboSegmentos.SelectedIndex = 0
                     cboSegmentos.Enabled = False
                 Else
                     cboSegmentos.Enabled = True
@@ -230,6 +232,7 @@ Public Class frmSelecionaInformações
                 cboFormadePagamento.SelectedValue = CLng(selecionado.FormaSelecionada)
 
                 If dt.Rows.Count = 1 Then
+                    cboFormadePagamento.SelectedIndex = 0
                     cboFormadePagamento.Enabled = False
                 Else
                     cboFormadePagamento.Enabled = True
@@ -352,6 +355,7 @@ Public Class frmSelecionaInformações
                 cboCondiçãodePagamento.SelectedValue = CLng(selecionado.CondiçãoSelecionada)
 
                 If dt.Rows.Count = 1 Then
+                    cboCondiçãodePagamento.SelectedIndex = 0
                     cboCondiçãodePagamento.Enabled = False
                 Else
                     cboCondiçãodePagamento.Enabled = True
