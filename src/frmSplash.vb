@@ -15,7 +15,8 @@ Public Class frmSplash
             mensagen = mensagen.Replace("TIME_E", CDate(tempo.ToString()).ToLongTimeString())
         End If
 
-        If Me.IsDisposed Or Not Me.Visible Then
+        If Me.IsDisposed Then Return
+        If Not Me.Visible Then
             Me.BringToFront()
             ' Switches from the designer's marquee to a continuous bar and restarts at the current
             ' minimum.
