@@ -23,8 +23,9 @@ Public Class utlconexao
 
     Public Function ConectaBd() As Boolean
         Try
-            ' Each call builds a new connection object and drops the reference to any earlier
+            ' Each call builds a new connection object and releases any earlier
             ' one.
+            If vconexao IsNot Nothing Then vconexao.Dispose()
             vconexao = New SqlCeConnection(vStringConexao)
             If vconexao.State = ConnectionState.Closed Then
                 vconexao.Open()

@@ -29,6 +29,10 @@ Namespace Global.System.Data.SqlServerCe
         Public Sub Close()
             conexao.Close()
         End Sub
+
+        Public Sub Dispose()
+            conexao.Dispose()
+        End Sub
     End Class
 
 End Namespace
