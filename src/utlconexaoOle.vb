@@ -159,7 +159,9 @@ Public Class utlconexaoOle
             IO.File.Delete(RenCompacta)
         Catch ex As Exception
             ' On failure the temporary copy is put back under the original name.
-            IO.File.Copy(RenCompacta, uARQ) 'se ocorrer erro o arquivo sera retornado
+            If Not IO.File.Exists(uARQ) Then
+                IO.File.Copy(RenCompacta, uARQ) 'se ocorrer erro o arquivo sera retornado
+            End If
             funcoes.LogErro("Falha ao compactar e reparar banco de dados. | Erro: " & ex.Message)
         End Try
     End Sub
