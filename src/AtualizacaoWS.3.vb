@@ -229,7 +229,8 @@ Partial Module AtualizacaoWS
 
 
         Catch ex As Exception
-            LogErro("Falha ao executar: Atualização.AtualizaMarketingLA")
+            DefiniIdiomaDoAPP2()
+            LogErro("Falha ao executar: Atualização.AtualizaMarketingLA - " & ex.ToString())
         End Try
     End Sub
 
@@ -371,7 +372,8 @@ Partial Module AtualizacaoWS
 
 
         Catch ex As Exception
-            LogErro("Falha ao executar: Atualização.AtualizaMarketingFU")
+            DefiniIdiomaDoAPP2()
+            LogErro("Falha ao executar: Atualização.AtualizaMarketingFU - " & ex.ToString())
         End Try
     End Sub
 
@@ -487,7 +489,8 @@ Partial Module AtualizacaoWS
 
 
         Catch ex As Exception
-            LogErro("Falha ao executar: Atualização.AtualizaMarketingSP")
+            DefiniIdiomaDoAPP2()
+            LogErro("Falha ao executar: Atualização.AtualizaMarketingSP - " & ex.ToString())
         End Try
     End Sub
 
