@@ -31,7 +31,7 @@ Module principal
     Public Credenciais As New System.Net.NetworkCredential
     Public conexãoLocal As Boolean = False
     Public SplashPrincipal As frmSplash
-    Public Declare Function SetForegroundWindow& Lib "user32" (ByVal hwnd&)
+    Public Declare Function SetForegroundWindow Lib "user32" (ByVal hwnd As IntPtr) As Integer
     Sub Main()
 
         Application.EnableVisualStyles()
