@@ -264,4 +264,39 @@ Public Class PedidoTests
         Assert.Equal(0L, Valor("select count(*) from valbera_pedcab where cod_pedidope = " & codigo))
     End Sub
 
+    <Fact>
+    Public Sub Trocar_cabeçalho_oferece_a_única_tabela_do_cliente_e_mantém_o_item_que_saiu_da_carga()
+        Pasta()
+        Dim codigo As Integer = FazPedido(1002, {"S"}, New List(Of String), {2004, 1, 5})
+        ' The order was saved on table 2, which client 1002 no longer has, and holds a product the carga no longer lists.
+        AtualizacaoWS.Command("update valbera_pedcab set cod_tabela = 2 where cod_pedidope = " & codigo, principal.ConexãoBD_Cliente.RetConexão).ExecuteNonQuery()
+        parametros.selecionado.TabelaSelecionada = "2"
+        Dim cmd = AtualizacaoWS.Command("insert into valbera_peditem values(?, ?, ?, ?, ?, ?, ?, ?, 0 , ?, ?, ?, ?, '', '', '', ?, ?, ?, 'S')", principal.ConexãoBD_Cliente.RetConexão)
+        For Each v As Object In {codigo, 1, 1002, 2, 9999, "UN", 1, 3, 3.5, 0, 0, principal.Info.idmaquina, 3.5, 0, 0}
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        cmd.ExecuteNonQuery()
+        Dim tabela As Object = Nothing, erros As New List(Of String)
+        AoAbrir(Of frmSelecionaInformações)(
+                Sub(s)
+                    tabela = s.cboTabela.SelectedValue
+                    s.cboFormadePagamento.SelectedValue = 1L
+                    s.cboCondiçãodePagamento.SelectedValue = 2L
+                    If s.btnconfirmar.Enabled Then s.btnconfirmar.PerformClick() Else s.Close()
+                End Sub, erros:=erros)
+
+        Dim f As New frmPedido_Digitar
+        Try
+            f.txtPedido.Text = codigo.ToString
+            f.btnTrocarCabeçalho.PerformClick()
+        Finally
+            f.Dispose()
+        End Try
+
+        Assert.Empty(erros)
+        Assert.Equal("1", Convert.ToString(tabela))
+        Assert.Equal("1", Convert.ToString(Valor("select cod_tabela from valbera_pedcab where cod_pedidope = " & codigo)))
+        Assert.Equal({"2004|UN|1|5|7.99|0|0", "9999|UN|1|3|3.5|0|0"}, Itens(codigo))
+    End Sub
+
 End Class
