@@ -1,9 +1,9 @@
 ' Stand-in for one member of Microsoft.VisualBasic.Devices.Network, as My.Computer.Network hands it to
 ' the program: DownloadFile(address, destinationFileName, userName, password, showUI,
 ' connectionTimeout, overwrite). Not Microsoft's code. Mono's member throws a NullReferenceException
-' while building its progress dialog when showUI is True (Versao.vb, AtualizacaoWS.3.vb), and does not
-' create a missing destination folder as the real member does. Every other member of
-' My.Computer.Network stays Mono's.
+' while building its progress dialog when showUI is True (Versao.vb,
+' AtualizacaoWS.LicencaEMarketing.vb), and does not create a missing destination folder as the real
+' member does. Every other member of My.Computer.Network stays Mono's.
 Namespace My
 
     Partial Friend Class MyComputer

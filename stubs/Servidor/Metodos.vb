@@ -340,7 +340,7 @@ Module Metodos
     End Function
 
     ''' <summary>
-    ''' This licence's closed orders, in the columns UpdatePedidosAnteriores (AtualizacaoWS.2.vb)
+    ''' This licence's closed orders, in the columns UpdatePedidosAnteriores (AtualizacaoWS.Banco.vb)
     ''' reads: "Pedidos" and "Itens" (quantities in packages).
     ''' </summary>
     Private Function Pedido_PegaAnteriores(ByVal Licenca As String) As DataSet
