@@ -13,8 +13,9 @@ Public Class SincronizacaoTests
 
     ''' <summary>
     ''' An order of client 1001 (table 1, company 1, 30 days), written by plain parameterised inserts in
-    ''' the column order of the program's own (frmPedido_Digitar.4.vb, .6.vb), with situacaope and
-    ''' cod_pedido; itens are {cod_produto, tipo_embalagem, qtd_embvenda, qtd_solicitada, valor}.
+    ''' the column order of the program's own (frmPedido_Digitar.Filtros.vb, .Quantidades.vb), with
+    ''' situacaope and cod_pedido; itens are {cod_produto, tipo_embalagem, qtd_embvenda, qtd_solicitada,
+    ''' valor}.
     ''' </summary>
     Private Shared Sub Pedido(ByVal cod_pedidope As Integer, ByVal situacaope As String, ByVal cod_pedido As Object, ParamArray itens()() As Object)
         Dim agora As String = Date.Now.ToString("yyyy-MM-dd HH:mm:ss")
