@@ -448,25 +448,21 @@ Partial Public Class frmPedido_Digitar
                 ' connection. Any error aborts the product load.
                 If Not Create_Carrinho Then
 
-                    Try
-                        Dim Sql2 = "select x.qtd_solicitada, x.desconto from valbera_peditem x where x.cod_produto = ? and x.qtd_embvenda = ? and  x.cod_pedidope = ?"
+                    Dim Sql2 = "select x.qtd_solicitada, x.desconto from valbera_peditem x where x.cod_produto = ? and x.qtd_embvenda = ? and  x.cod_pedidope = ?"
 
-                        Dim cmd2 As New OleDbCommand(Sql2, ConexãoBD_Cliente.RetConexão)
-                        cmd2.Parameters.AddWithValue("?", tbprod.Rows(linha_prod).Item("cod_produto"))
-                        cmd2.Parameters.AddWithValue("?", tbprod.Rows(linha_prod).Item("qtd_embvenda"))
-                        cmd2.Parameters.AddWithValue("?", Cod_pedidoPe)
-                        Dim da2 As New OleDbDataAdapter(cmd2)
-                        Dim ds2 As New DataSet
-                        da2.Fill(ds2)
+                    Dim cmd2 As New OleDbCommand(Sql2, ConexãoBD_Cliente.RetConexão)
+                    cmd2.Parameters.AddWithValue("?", tbprod.Rows(linha_prod).Item("cod_produto"))
+                    cmd2.Parameters.AddWithValue("?", tbprod.Rows(linha_prod).Item("qtd_embvenda"))
+                    cmd2.Parameters.AddWithValue("?", Cod_pedidoPe)
+                    Dim da2 As New OleDbDataAdapter(cmd2)
+                    Dim ds2 As New DataSet
+                    da2.Fill(ds2)
 
-                        If ds2.Tables.Item(0).Rows.Count > 0 Then
-                            tbprod.Rows(linha_prod).Item("qtd_solicitada") = ds2.Tables.Item(0).Rows(0).Item("qtd_solicitada").ToString
-                            tbprod.Rows(linha_prod).Item("desconto") = ds2.Tables.Item(0).Rows(0).Item("desconto").ToString
+                    If ds2.Tables.Item(0).Rows.Count > 0 Then
+                        tbprod.Rows(linha_prod).Item("qtd_solicitada") = ds2.Tables.Item(0).Rows(0).Item("qtd_solicitada").ToString
+                        tbprod.Rows(linha_prod).Item("desconto") = ds2.Tables.Item(0).Rows(0).Item("desconto").ToString
 
-                        End If
-                    Catch ex As Exception
-                        Throw
-                    End Try
+                    End If
 
                 End If
             Next
