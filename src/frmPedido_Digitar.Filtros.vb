@@ -282,7 +282,7 @@ Partial Public Class frmPedido_Digitar
             ' Numeric text also matches cod_produto exactly. The combo conditions are joined only
             ' to the description branches, so a code or barcode match shows even outside the
             ' selected category, supplier, promotion or balance.
-            If IsNumeric(txtPesquisar.Text) AndAlso Long.TryParse(txtPesquisar.Text, Nothing) Then
+            If Long.TryParse(txtPesquisar.Text, Nothing) Then
                 If filtroCombos = String.Empty Then
                     filtroTexto = "(cod_produto = " & txtPesquisar.Text & ") or (" & filtroDescricao & ") or (" & filtroDescricaoDetalhada & ") or (cod_barras = '" & txtPesquisar.Text & "')"
                 Else
