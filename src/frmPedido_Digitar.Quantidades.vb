@@ -7,8 +7,8 @@ Partial Public Class frmPedido_Digitar
     Private Sub dtgvProdutos_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles dtgvProdutos.CellParsing
         If e.RowIndex >= 0 Then
             ' This counts only the digits, so "1.000" is accepted as 1000. A rejected entry
-            ' keeps the cell's previous value. Exit Sub also skips the final
-            ' DefiniIdiomaDoAPP2 call and the reset of NumeroDaLinha.
+            ' keeps the cell's previous value. Exit Sub also skips the final DefiniIdiomaDoAPP2
+            ' call and the reset of NumeroDaLinha.
             If e.ColumnIndex = qtde.Index And Regex.Replace(e.Value.ToString, "[^0-9]", "").Length > 4 Then
                 MessageBox.Show("A quantidade não pode ser maior que 9.999 itens.", "Verfique", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 e.Value = dtgvProdutos(e.ColumnIndex, e.RowIndex).Value

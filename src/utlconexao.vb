@@ -23,8 +23,7 @@ Public Class utlconexao
 
     Public Function ConectaBd() As Boolean
         Try
-            ' Each call builds a new connection object and releases any earlier
-            ' one.
+            ' Each call builds a new connection object and releases any earlier one.
             If vconexao IsNot Nothing Then vconexao.Dispose()
             vconexao = New SqlCeConnection(vStringConexao)
             If vconexao.State = ConnectionState.Closed Then
